@@ -1,0 +1,4 @@
+Partial Class SellEntry
+    Inherits System.Windows.Forms.Form
+
+End Class
