@@ -179,12 +179,12 @@ Public Class MDIMain
                 MSellEntry.Show()
                 MSellEntry.BringToFront()
             Else
-                MSellEntry = New SellEntry1
+                MSellEntry = New SellEntry
                 MSellEntry.MdiParent = Me
                 MSellEntry.Show()
             End If
         Else
-            MSellEntry = New SellEntry1
+            MSellEntry = New SellEntry
             MSellEntry.MdiParent = Me
             MSellEntry.Show()
         End If

@@ -27,7 +27,7 @@ Partial Public Class SellEntry
         ' Set left, right, top and  bottom margins
         Dim pdfdoc = New Document(New Rectangle(PrintPaperSize * 72, tableheight), 5.0F, 5.0F, 5.0F, 5.0F)
         ' Create a PdfWriter for our output file
-        Dim pdfwriter = PdfWriter.GetInstance(pdfdoc, New FileStream(fname, FileMode.Create))
+        Dim pdfwriter As PdfWriter = PdfWriter.GetInstance(pdfdoc, New FileStream(fname, FileMode.Create))
         pdfdoc.Open()
         scom3 = New SQLiteCommand("select * from appsetting", scon)
         sdr3 = scom3.ExecuteReader
@@ -278,6 +278,14 @@ Partial Public Class SellEntry
         sdr1.Close()
         pdfdoc.Close()
         pdfdoc = Nothing
+    End Sub
+
+    ''' <summary>
+    ''' The bill for 3-inch paper, the default size. PDF_Papersize2 takes its page and table widths
+    ''' from PrintPaperSize and its columns are laid out for 216 points, so it makes this size.
+    ''' </summary>
+    Private Sub PDF_Papersize3(ByVal fname As String)
+        PDF_Papersize2(fname)
     End Sub
     Private Sub CreatePDF()
         Dim input As String

@@ -412,7 +412,7 @@ Partial Public Class SellEntry
 
         da.Fill(dbset, "product")
 
-        Dim report As New Label5by25
+        Dim report As New Label5by25name
         Dim noofPrint As Integer = 2
 
         Dim r As DataRow

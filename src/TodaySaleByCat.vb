@@ -96,7 +96,7 @@ Public Class TodaySaleByCat
 
             no = 1
             ' Day and month are not zero-padded.
-            filename = "TodaySalesByCategories" & Day(Now()) & "-" + (Month(Now()).ToString()) + "-" & Year(Now())
+            filename = "TodaySalesByCategories" & Microsoft.VisualBasic.Day(Now()) & "-" + (Month(Now()).ToString()) + "-" & Year(Now())
             str = filename
             deskpath = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory)
             info = New System.IO.FileInfo(deskpath & "\" & filename & ".xls")

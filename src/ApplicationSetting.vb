@@ -1,0 +1,3 @@
+Public Class ApplicationSetting
+    Inherits Form
+End Class

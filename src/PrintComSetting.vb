@@ -1,0 +1,3 @@
+Public Class PrintComSetting
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class SaleByBrand
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class SalesByCategories
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class SalesByProducts
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class SalesSummary
+    Inherits Form
+End Class

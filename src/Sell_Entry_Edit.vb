@@ -1,0 +1,3 @@
+Public Class Sell_Entry_Edit
+    Inherits Form
+End Class

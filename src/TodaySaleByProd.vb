@@ -1,0 +1,3 @@
+Public Class TodaySaleByProd
+    Inherits Form
+End Class
