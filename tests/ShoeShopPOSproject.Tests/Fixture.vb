@@ -59,9 +59,12 @@ Public MustInherit Class Fixture
         Return list
     End Function
 
+    ''' <summary>The titles of the message boxes that Answer closed, in order.</summary>
+    Protected ReadOnly Answered As New List(Of String)
+
     ''' <summary>
     ''' Answers the next message box with the given button: a timer on the UI thread ticks inside
-    ''' the box's modal loop and closes it.
+    ''' the box's modal loop, notes its title and closes it.
     ''' </summary>
     Protected Sub Answer(ByVal result As DialogResult)
         Dim t As New Timer With {.Interval = 50}
@@ -69,6 +72,7 @@ Public MustInherit Class Fixture
                                For Each f As Form In Application.OpenForms
                                    If f.Modal Then
                                        t.Stop()
+                                       Answered.Add(f.Text)
                                        f.DialogResult = result
                                        Return
                                    End If
