@@ -11,7 +11,7 @@ CREATE TABLE ladger (id INTEGER PRIMARY KEY, ladgerdate DATE, ladgerprdid TEXT, 
 CREATE TABLE purchase (id INTEGER PRIMARY KEY, purinvoiceid TEXT, purinvoicedate TEXT, vendorname TEXT, qtytotal REAL,
   pricetotal REAL, saleamttotal REAL, puramttotal REAL, gstamttotal REAL, tottotal REAL);
 CREATE TABLE purchaseproduct (id INTEGER PRIMARY KEY, purchase INTEGER, prdid TEXT, itemname TEXT, qty REAL, itemprice REAL,
-  saleamt REAL, puramt REAL, gstamt REAL, totalamt REAL, hsncode TEXT, productname TEXT);
+  saleamt REAL, puramt REAL, gstamt REAL, totalamt REAL, category TEXT, brand TEXT);
 CREATE TABLE sale (id INTEGER PRIMARY KEY, invoiceid INTEGER, invoicedate DATE, custname TEXT, custmobile TEXT, sub_total REAL,
   qty_total REAL, discount_total REAL, tax_total REAL, grand_total REAL);
 CREATE TABLE saleproduct (id INTEGER PRIMARY KEY, sale INTEGER, prdid TEXT, hsncode TEXT, itemname TEXT, itemqty REAL,

@@ -110,8 +110,11 @@ Namespace Global.System.Data.OleDb
             Return ToSQLite().ExecuteScalar()
         End Function
 
+        ''' <summary>A statement that returns no rows is run to its end and its reader closed, as OLE DB does.</summary>
         Public Function ExecuteReader() As OleDbDataReader
-            Return New OleDbDataReader(ToSQLite().ExecuteReader())
+            Dim r = ToSQLite().ExecuteReader()
+            If r.FieldCount = 0 Then r.Close()
+            Return New OleDbDataReader(r)
         End Function
     End Class
 
