@@ -104,8 +104,10 @@ Public Class CustomerMaster
         Try
             ' GCustMob is set outside this form. It is cleared after loading so that later
             ' activations do not overwrite the fields again. If several rows share the mobile, the
-            ' fields end up holding the last row read.
-            If GCustMob <> "" Then
+            ' fields end up holding the last row read. Mono raises Activated once, before Load, for an
+            ' MDI child, so the fields are filled only once Load has filled the grid, and Load calls
+            ' this itself.
+            If GCustMob <> "" And dgcustomer.DataSource IsNot Nothing Then
                 scom1 = New SQLiteCommand("select * from customer where cust_mobilenew=@mobile ", scon)
                 scom1.Parameters.AddWithValue("@mobile", GCustMob)
                 sdr1 = scom1.ExecuteReader
@@ -135,6 +137,7 @@ Public Class CustomerMaster
             EnableText(False)
             EnableButton(True)
             ClearText()
+            CustomerMaster_Activated(sender, e)
         Catch ex As Exception
             MsgBox(ex.Message + ex.StackTrace + ex.ToString, , "Error in Load")
         End Try

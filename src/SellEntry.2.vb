@@ -367,6 +367,7 @@ Partial Public Class SellEntry
 
     Private Sub CreatePDFClearInfo()
         Try
+            CreatePDF()
             ClearCustDetails()
             dgvSellItems.Rows.Clear()
             txtp3discount.Clear()

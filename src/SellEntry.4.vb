@@ -390,8 +390,8 @@ Partial Public Class SellEntry
             scom1 = New SQLiteCommand("select * from customer where cust_mobilenew = @custmobile ", scon)
             scom1.Parameters.AddWithValue("@custmobile", txtcustmobile.Text)
             sdr1 = scom1.ExecuteReader
-            ' Unlike the name lookup, this branch does not set mycustid.
             If sdr1.Read Then
+                mycustid = sdr1!id
                 txtcustname.Text = sdr1!cust_namenew
                 txtcustmobile.Text = sdr1!cust_mobilenew
                 cmbarea.Text = sdr1!custaddressnew

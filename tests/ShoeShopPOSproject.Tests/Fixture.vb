@@ -133,11 +133,11 @@ Public MustInherit Class Fixture
 
     ''' <summary>Closes every window and both databases; a box that nobody answered fails the test.</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
-        Boxes.Stop()
         ObjMain.Dispose()
         For Each f In Application.OpenForms.Cast(Of Form).ToList()
             f.Dispose()
         Next
+        Boxes.Stop()
         con.Close()
         scon.Close()
         SQLiteConnection.ClearAllPools()
