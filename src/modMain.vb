@@ -1,5 +1,6 @@
 Imports System.Data.OleDb
 Imports System.Data.SQLite
+Imports Excel = Microsoft.Office.Interop.Excel
 
 ''' <summary>
 ''' Shared connections, commands, open forms and settings of the program, and the numbering,
@@ -162,5 +163,69 @@ Module modMain
         c.Parameters.AddWithValue("@custid", custid)
         c.Parameters.AddWithValue("@closing", opening + plus - minus)
         c.ExecuteNonQuery()
+    End Sub
+
+    ''' <summary>Shows the rows of a report's query in its grid, amounts to two decimals.</summary>
+    Public Sub FillGrid(ByVal grid As DataGridView, ByVal dt As DataTable)
+        grid.Rows.Clear()
+        For Each row As DataRow In dt.Rows
+            grid.Rows.Add(row.ItemArray.Select(Function(v) If(TypeOf v Is Double, FormatNumber(v, 2), v)).ToArray())
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' POS sales of the days from datefrom to dateto (yyyy-MM-dd), grouped by the given saleproduct
+    ''' columns: quantity, sub total, tax and grand total of each group, then the bills' totals.
+    ''' </summary>
+    Public Sub GroupSales(ByVal grid As DataGridView, ByVal groupBy As String, ByVal datefrom As String, ByVal dateto As String, ByVal lblcount As Label, ByVal lblsubtotal As Label, ByVal lbltaxtotal As Label, ByVal lblgrandtotal As Label)
+        Dim dt As New DataTable
+        Dim sda As New SQLiteDataAdapter("select " & groupBy & ",sum(saleproduct.item_qty),sum(saleproduct.item_ttl_price),sum(saleproduct.item_tax_ttl),sum(saleproduct.item_ttl_price+saleproduct.item_tax_ttl) from sale,saleproduct where sale.id=saleproduct.sale and sale.payment_date between @from and @to group by " & groupBy & " order by " & groupBy, scon)
+        sda.SelectCommand.Parameters.AddWithValue("@from", datefrom)
+        sda.SelectCommand.Parameters.AddWithValue("@to", dateto)
+        sda.Fill(dt)
+        FillGrid(grid, dt)
+        lblcount.Text = dt.Rows.Count & " Records"
+        Dim c As New SQLiteCommand("select ifnull(sum(sub_total),0),ifnull(sum(tax_total),0),ifnull(sum(grand_total),0) from sale where payment_date between @from and @to", scon)
+        c.Parameters.AddWithValue("@from", datefrom)
+        c.Parameters.AddWithValue("@to", dateto)
+        Dim r = c.ExecuteReader()
+        r.Read()
+        lblsubtotal.Text = FormatNumber(r(0), 2)
+        lbltaxtotal.Text = FormatNumber(r(1), 2)
+        lblgrandtotal.Text = FormatNumber(r(2), 2)
+        r.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Writes a report grid, headers first, to a new sheet name_day-month-year.xls on the Desktop
+    ''' (with _1, _2 ... when that file exists) and opens it, as the other reports do.
+    ''' </summary>
+    Public Sub ExportGrid(ByVal grid As DataGridView, ByVal name As String)
+        Dim deskpath = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory)
+        Dim str = name & "_" & Now.Day & "-" & Now.Month & "-" & Now.Year
+        Dim filename = str
+        Dim no = 1
+        Do While IO.File.Exists(deskpath & "\" & filename & ".xls")
+            filename = str & "_" & no
+            no += 1
+        Loop
+        filename = deskpath & "\" & filename & ".xls"
+        Dim xlapp As New Excel.Application
+        Dim xlbook = xlapp.Workbooks.Add()
+        Dim xlsheet As Excel.Worksheet = xlbook.Sheets("sheet1")
+        xlsheet.Columns.ColumnWidth = 15
+        For c = 0 To grid.Columns.Count - 1
+            xlsheet.Range(Chr(65 + c) & 1).Value = grid.Columns(c).HeaderText
+            For r = 0 To grid.Rows.Count - 1
+                xlsheet.Range(Chr(65 + c) & (r + 2)).Value = grid.Rows(r).Cells(c).Value
+            Next
+        Next
+        xlsheet.Range("A1", Chr(64 + grid.Columns.Count) & 1).Font.Bold = True
+        xlsheet.SaveAs(filename)
+        xlbook.Close()
+        xlapp.Quit()
+        xlapp = New Excel.Application
+        xlapp.Visible = True
+        xlapp.Workbooks.Open(filename).Worksheets("Sheet1").Activate()
     End Sub
 End Module
