@@ -85,20 +85,14 @@ Module modMain
 
     ''' <summary>One more than the highest id of table, in the database that holds it; 1 when empty.</summary>
     Public Function FindNextNo(ByVal table As String) As Integer
-        Dim sql = "select max(id) from " & table
-        Dim max As Object
-        If PosTables.Contains(table.ToLower()) Then
-            max = New SQLiteCommand(sql, scon).ExecuteScalar()
-        Else
-            max = New OleDbCommand(sql, con).ExecuteScalar()
-        End If
+        If Not PosTables.Contains(table.ToLower()) Then Return NextId(table, Nothing)
+        Dim max = New SQLiteCommand("select max(id) from " & table, scon).ExecuteScalar()
         Return If(IsDBNull(max), 0, CInt(max)) + 1
     End Function
 
     ''' <summary>FindNextNo for a shop table, inside the open transaction trans.</summary>
     Public Function FindNextNoTrans(ByVal table As String) As Integer
-        Dim max = New OleDbCommand("select max(id) from " & table, con, trans).ExecuteScalar()
-        Return If(IsDBNull(max), 0, CInt(max)) + 1
+        Return NextId(table, trans)
     End Function
 
     ''' <summary>A formatted amount without its group separators, so that it can stand in SQL.</summary>

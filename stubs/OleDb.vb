@@ -12,7 +12,6 @@ Namespace Global.System.Data.OleDb
     End Enum
 
     Public Class OleDbConnection
-        Implements IDisposable
         Friend Inner As SQLiteConnection
 
         ''' <summary>Takes "Data Source=path" from an OLE DB connection string.</summary>
@@ -29,19 +28,9 @@ Namespace Global.System.Data.OleDb
             Inner.Close()
         End Sub
 
-        Public ReadOnly Property State() As ConnectionState
-            Get
-                Return Inner.State
-            End Get
-        End Property
-
         Public Function BeginTransaction(ByVal level As IsolationLevel) As OleDbTransaction
             Return New OleDbTransaction(Inner.BeginTransaction())
         End Function
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            Inner.Dispose()
-        End Sub
     End Class
 
     Public Class OleDbTransaction
