@@ -95,6 +95,7 @@ Public Class CustomerMaster
             sda = New SQLiteDataAdapter(query, scon)
             sda.Fill(dt)
             lblcount.Text = dt.Rows.Count & " Records"
+            dgcustomer.Enabled = dt.Rows.Count > 0
             dgcustomer.DataSource = dt
         Catch ex As Exception
             MsgBox(ex.Message, , "Show Grid Error")

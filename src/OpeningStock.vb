@@ -49,6 +49,7 @@ Public Class OpeningStock
             da.Fill(dt)
             ' The count shows the rows just loaded, not a separate count query.
             lblcount.Text = dt.Rows.Count & " Records"
+            dgopenstock.Enabled = dt.Rows.Count > 0
             dgopenstock.DataSource = dt
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Show Grid Error")

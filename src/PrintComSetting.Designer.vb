@@ -17,7 +17,7 @@ Partial Class PrintComSetting
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.Label1 = New System.Windows.Forms.Label
-        Me.txtreceiptsize = New System.Windows.Forms.TextBox
+        Me.cmbreceiptsize = New System.Windows.Forms.ComboBox
         Me.Label2 = New System.Windows.Forms.Label
         Me.txtdiscountper = New System.Windows.Forms.TextBox
         Me.Label3 = New System.Windows.Forms.Label
@@ -36,13 +36,15 @@ Partial Class PrintComSetting
         Me.Label1.Size = New System.Drawing.Size(170, 20)
         Me.Label1.Text = "Receipt Size (inches) :"
         '
-        'txtreceiptsize
+        'cmbreceiptsize
         '
-        Me.txtreceiptsize.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtreceiptsize.Location = New System.Drawing.Point(195, 20)
-        Me.txtreceiptsize.Name = "txtreceiptsize"
-        Me.txtreceiptsize.Size = New System.Drawing.Size(300, 22)
-        Me.txtreceiptsize.TabIndex = 0
+        Me.cmbreceiptsize.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmbreceiptsize.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cmbreceiptsize.Items.AddRange(New Object() {"2", "3", "4"})
+        Me.cmbreceiptsize.Location = New System.Drawing.Point(195, 20)
+        Me.cmbreceiptsize.Name = "cmbreceiptsize"
+        Me.cmbreceiptsize.Size = New System.Drawing.Size(300, 22)
+        Me.cmbreceiptsize.TabIndex = 0
         '
         'Label2
         '
@@ -123,7 +125,7 @@ Partial Class PrintComSetting
         Me.ClientSize = New System.Drawing.Size(520, 210)
         Me.Controls.Add(Me.cmdclose)
         Me.Controls.Add(Me.cmdsave)
-        Me.Controls.Add(Me.txtreceiptsize)
+        Me.Controls.Add(Me.cmbreceiptsize)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.txtdiscountper)
         Me.Controls.Add(Me.Label2)
@@ -137,7 +139,7 @@ Partial Class PrintComSetting
         Me.PerformLayout()
     End Sub
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents txtreceiptsize As System.Windows.Forms.TextBox
+    Friend WithEvents cmbreceiptsize As System.Windows.Forms.ComboBox
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents txtdiscountper As System.Windows.Forms.TextBox
     Friend WithEvents Label3 As System.Windows.Forms.Label

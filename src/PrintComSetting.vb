@@ -10,7 +10,7 @@ Public Class PrintComSetting
         com1 = New OleDbCommand("select * from settings", con)
         dr1 = com1.ExecuteReader()
         If dr1.Read Then
-            txtreceiptsize.Text = dr1("receiptsize").ToString
+            cmbreceiptsize.Text = dr1("receiptsize").ToString
             txtdiscountper.Text = dr1("discountper").ToString
             txtlmargin.Text = dr1("lmargin").ToString
             txtrmargin.Text = dr1("rmargin").ToString
@@ -25,7 +25,7 @@ Public Class PrintComSetting
     Private Sub cmdsave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdsave.Click
         Try
             com1 = New OleDbCommand("update settings set receiptsize=?,discountper=?,lmargin=?,rmargin=?", con)
-            com1.Parameters.AddWithValue("@receiptsize", CInt(Val(txtreceiptsize.Text)))
+            com1.Parameters.AddWithValue("@receiptsize", CInt(Val(cmbreceiptsize.Text)))
             com1.Parameters.AddWithValue("@discountper", Val(txtdiscountper.Text))
             com1.Parameters.AddWithValue("@lmargin", Val(txtlmargin.Text))
             com1.Parameters.AddWithValue("@rmargin", Val(txtrmargin.Text))
@@ -33,7 +33,7 @@ Public Class PrintComSetting
                 com1.CommandText = "insert into settings (receiptsize,discountper,lmargin,rmargin,lstyleid) values (?,?,?,?," & MyLStyleId & ")"
                 com1.ExecuteNonQuery()
             End If
-            PrintPaperSize = If(Val(txtreceiptsize.Text) = 0, 3, CInt(Val(txtreceiptsize.Text)))
+            PrintPaperSize = If(Val(cmbreceiptsize.Text) = 0, 3, CInt(Val(cmbreceiptsize.Text)))
             DiscPer = If(Val(txtdiscountper.Text) = 0, 40, Val(txtdiscountper.Text))
             LMargin = If(Val(txtlmargin.Text) = 0, 5, Val(txtlmargin.Text))
             RMargin = If(Val(txtrmargin.Text) = 0, 5, Val(txtrmargin.Text))

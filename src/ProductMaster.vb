@@ -127,6 +127,7 @@ Public Class ProductMaster
             ' The count and grid reflect whatever query and queryparams hold at the call. On an
             ' error the message box shows and the grid keeps its previous contents.
             lblcount.Text = dt.Rows.Count & " Records"
+            dgproduct.Enabled = dt.Rows.Count > 0
             dgproduct.DataSource = dt
         Catch ex As Exception
             MsgBox(ex.Message, , "Show Grid Error")

@@ -54,7 +54,7 @@ Public Class PurchaseDisplay
         com1 = New OleDbCommand("select Sum(qtytotal) from purchase", con)
         ' This is the total over all purchases and is set only on load, so a search does not
         ' change it.
-        totqty = com1.ExecuteScalar
+        totqty = Val(com1.ExecuteScalar.ToString)
         lblqtytotal.Text = totqty
     End Sub
 
@@ -64,6 +64,7 @@ Public Class PurchaseDisplay
             da = New OleDbDataAdapter(query, con)
             da.Fill(dt)
             lblcount.Text = dt.Rows.Count & " Records"
+            dgpurchase.Enabled = dt.Rows.Count > 0
             dgpurchase.DataSource = dt
             ' tot must be reset on every fill, because FindSearchEntries walks exactly this many
             ' grid rows when it builds the item list for the export.
@@ -82,6 +83,7 @@ Public Class PurchaseDisplay
             da1 = New OleDbDataAdapter("Select * from purchaseproduct order by id", con)
             da1.Fill(dt)
             lblcount1.Text = dt.Rows.Count & " Records"
+            dgpurchaseproduct.Enabled = dt.Rows.Count > 0
             dgpurchaseproduct.DataSource = dt
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Show Grid Error")
@@ -108,6 +110,7 @@ Public Class PurchaseDisplay
             ' myid is an Integer, so only a number is joined into this SQL.
             da = New OleDbDataAdapter("Select * from purchaseproduct where purchase=" & myid, con)
             da.Fill(dt)
+            dgpurchaseproduct.Enabled = dt.Rows.Count > 0
             dgpurchaseproduct.DataSource = dt
             dgpurchaseproduct.Visible = True
             lblcount1.Text = dt.Rows.Count & " Records"
@@ -246,17 +249,17 @@ Public Class PurchaseDisplay
             com1 = New OleDbCommand(subquery, con)
             dr1 = com1.ExecuteReader
             While dr1.Read
-                xlWorkSheet1.Range("A" & k).Value = dr1(0)
-                xlWorkSheet1.Range("B" & k).Value = dr1(1)
-                xlWorkSheet1.Range("C" & k).Value = dr1(2)
-                xlWorkSheet1.Range("D" & k).Value = dr1(3)
-                xlWorkSheet1.Range("E" & k).Value = dr1(4)
-                xlWorkSheet1.Range("F" & k).Value = dr1(5)
-                xlWorkSheet1.Range("G" & k).Value = dr1(6)
-                xlWorkSheet1.Range("H" & k).Value = dr1(7)
-                xlWorkSheet1.Range("I" & k).Value = dr1(8)
-                xlWorkSheet1.Range("J" & k).Value = dr1(9)
-                xlWorkSheet1.Range("K" & k).Value = dr1(10)
+                xlWorkSheet1.Range("A" & k).Value = dr1(1)
+                xlWorkSheet1.Range("B" & k).Value = dr1(2)
+                xlWorkSheet1.Range("C" & k).Value = dr1(3)
+                xlWorkSheet1.Range("D" & k).Value = dr1(4)
+                xlWorkSheet1.Range("E" & k).Value = dr1(5)
+                xlWorkSheet1.Range("F" & k).Value = dr1(6)
+                xlWorkSheet1.Range("G" & k).Value = dr1(7)
+                xlWorkSheet1.Range("H" & k).Value = dr1(8)
+                xlWorkSheet1.Range("I" & k).Value = dr1(9)
+                xlWorkSheet1.Range("J" & k).Value = dr1(10)
+                xlWorkSheet1.Range("K" & k).Value = dr1(11)
                 k = k + 1
             End While
             dr1.Close()

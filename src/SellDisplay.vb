@@ -39,7 +39,7 @@ Public Class SellDisplay
         com1 = New OleDbCommand("select Sum(qty_total) from sale", con)
         ' This totals quantity over all sales and is not recalculated when a search narrows the
         ' grid.
-        totqty = com1.ExecuteScalar
+        totqty = Val(com1.ExecuteScalar.ToString)
         lblqtytotal.Text = totqty
     End Sub
     ''' <summary>
@@ -51,6 +51,7 @@ Public Class SellDisplay
             da = New OleDbDataAdapter(query, con)
             da.Fill(dt)
             lblcount.Text = dt.Rows.Count & " Records"
+            dgsell.Enabled = dt.Rows.Count > 0
             dgsell.DataSource = dt
             tot = dt.Rows.Count
         Catch ex As Exception
@@ -63,6 +64,7 @@ Public Class SellDisplay
             da1 = New OleDbDataAdapter("select Sale,Prdid,HSNCode,ItemName,ItemQty,ItemBaseAmt,ItemDiscount,ItemTax,ItemTaxAmt,ItemTotAmt from saleproduct order by id", con)
             da1.Fill(dt)
             lblcount1.Text = dt.Rows.Count & " Records"
+            dgsellproduct.Enabled = dt.Rows.Count > 0
             dgsellproduct.DataSource = dt
         Catch ex As Exception
             MsgBox(ex.Message, , "Show Grid Error")
@@ -89,6 +91,7 @@ Public Class SellDisplay
             myid = dgsell.Item(pos, 0)
             da1 = New OleDbDataAdapter("Select Sale,Prdid,HSNCode,ItemName,ItemQty,ItemBaseAmt,ItemDiscount,ItemTax,ItemTaxAmt,ItemTotAmt from saleproduct where sale=" & myid, con)
             da1.Fill(dt)
+            dgsellproduct.Enabled = dt.Rows.Count > 0
             dgsellproduct.DataSource = dt
             dgsellproduct.Visible = True
             lblcount1.Text = dt.Rows.Count & " Records"

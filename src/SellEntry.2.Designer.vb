@@ -213,6 +213,7 @@ Partial Class SellEntry
         Me.dgvSellItems.Location = New System.Drawing.Point(6, 82)
         Me.dgvSellItems.Name = "dgvSellItems"
         Me.dgvSellItems.RowHeadersWidth = 4
+        Me.dgvSellItems.RowTemplate.Height = 30
         Me.dgvSellItems.Size = New System.Drawing.Size(456, 347)
         Me.dgvSellItems.TabIndex = 4
         'itemname

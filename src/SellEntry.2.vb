@@ -85,6 +85,7 @@ Partial Public Class SellEntry
                         txtpmanprice.Clear()
                         lblpmanprice.Text = "Rs. " & uprice & " Per " & "& " & base & " " & baseunitname
                         panelmanual.Show()
+                        panelmanual.BringToFront()
                     End If
 
                 ElseIf weighttype = "2" Then
@@ -93,6 +94,7 @@ Partial Public Class SellEntry
                     txtpmanprice.Clear()
                     lblpmanprice.Text = "Rs. " & uprice & " Per " & "& " & base & " " & baseunitname
                     panelmanual.Show()
+                    panelmanual.BringToFront()
                 End If
             End If
 
@@ -312,7 +314,7 @@ Partial Public Class SellEntry
             invname = "Invoice" & myid & "_" & Now.Date.ToString.Replace("/", "-") & "_" & Now.Hour & "." & Now.Minute & "." & Now.Second & ".txt"
             ' The values are positional, so their order must match the sale table's columns. myid
             ' fills two of them.
-            scom1 = New SQLiteCommand("insert into sale values (" & Rep(lbldiscount.Text) & "," & Rep(lbltotal.Text) & ",'" & datestr & "'," & Rep(lblsubtotal.Text) & "," & lbltax.Text & "," & lbldeliverycharge.Text & "," & myid & "," & myid & ",@mobile,@area,@pincode,@invname,'No',@name,@ordertype) ", scon)
+            scom1 = New SQLiteCommand("insert into sale values (" & Rep(lbldiscount.Text) & "," & Rep(lbltotal.Text) & ",'" & datestr & "'," & Rep(lblsubtotal.Text) & "," & Rep(lbltax.Text) & "," & Rep(lbldeliverycharge.Text) & "," & myid & "," & myid & ",@mobile,@area,@pincode,@invname,'No',@name,@ordertype) ", scon)
             scom1.Parameters.AddWithValue("@mobile", txtcustmobile.Text)
             scom1.Parameters.AddWithValue("@area", cmbarea.Text)
             scom1.Parameters.AddWithValue("@pincode", cmbpincode.Text)
@@ -390,6 +392,7 @@ Partial Public Class SellEntry
         rbcash.Checked = True
         panelpay.Location = New Point(350, 85)
         panelpay.Show()
+        panelpay.BringToFront()
 
     End Sub
 

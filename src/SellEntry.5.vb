@@ -315,6 +315,7 @@ Partial Public Class SellEntry
                                 txtpmanprice.Clear()
                                 lblpmanprice.Text = "Rs. " & uprice & " Per & " & base & " " & baseunitname
                                 panelmanual.Show()
+                                panelmanual.BringToFront()
                             End If
                         ElseIf weighttype = "2" Then
                             txtpmankg.Clear()
@@ -322,6 +323,7 @@ Partial Public Class SellEntry
                             txtpmanprice.Clear()
                             lblpmanprice.Text = "Rs. " & uprice & " Per & " & base & " " & baseunitname
                             panelmanual.Show()
+                            panelmanual.BringToFront()
                         End If
                     End If
                 Else
@@ -379,6 +381,7 @@ Partial Public Class SellEntry
                                 txtpmanprice.Clear()
                                 lblpmanprice.Text = "Rs. " & uprice & " Per & " & base & " " & baseunitname
                                 panelmanual.Show()
+                                panelmanual.BringToFront()
                             End If
                         ElseIf weighttype = "2" Then
                             txtpmankg.Clear()
@@ -386,6 +389,7 @@ Partial Public Class SellEntry
                             txtpmanprice.Clear()
                             lblpmanprice.Text = "Rs. " & uprice & " Per & " & base & " " & baseunitname
                             panelmanual.Show()
+                            panelmanual.BringToFront()
                         End If
                     End If
                 Else

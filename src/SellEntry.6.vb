@@ -269,6 +269,7 @@ Partial Public Class SellEntry
 
     Private Sub cmddcharge_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmddcharge.Click
         Paneld.Show()
+        Paneld.BringToFront()
         ' The box is cleared before focus so each delivery charge is typed fresh.
         txtpaneldcharge.Clear()
         txtpaneldcharge.Focus()

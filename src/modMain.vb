@@ -67,13 +67,14 @@ Module modMain
     Public RFlag As Boolean
 
     ''' <summary>
-    ''' Creates the folders the program writes to beside AppPath and opens the shop database (con)
-    ''' and the POS database (scon) in AppPath\data.
+    ''' Creates the folders the program writes to beside AppPath and the Desktop, and opens the shop
+    ''' database (con) and the POS database (scon) in AppPath\data.
     ''' </summary>
     Public Sub OpenDatabases()
         For Each folder In {"data", "BackupFolder", "Invoice", "Receipt"}
             IO.Directory.CreateDirectory(IO.Path.Combine(AppPath, folder))
         Next
+        IO.Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory))
         con = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & IO.Path.Combine(AppPath, "data", "ShoeShop.mdb"))
         con.Open()
         scon = New SQLiteConnection("Data Source=" & IO.Path.Combine(AppPath, "data", "POS.db"))

@@ -185,12 +185,14 @@ Public Class SellTests
     Public Sub CashSavesTheBillItsLinesAndStockAndWritesTheInvoice()
         se.txtcustname.Text = "Asha"
         Raise(se, "txtcustname_LostFocus")
-        ClickControl(Tile(1))
-        ClickControl(Tile(1))
+        ' Nine at 1,000 with 12 % tax: the tax, 1,080.00, is written without its group separator.
+        For i = 1 To 9
+            ClickControl(Tile(1))
+        Next
         Pay(False)
-        Assert.Equal({"0|2240|1|2000|240|1|9876543210|Asha|Order Confirmed"}, PosRows("select discount_total,grand_total,id,sub_total,tax_total,bill_id,cust_mobile,cust_name,ordertype from sale"))
-        Assert.Equal({"1|101|Runner|Shoes|1000|2|2000|240|1"}, PosRows("select categorytype,prdid,item_name,categoryname,item_price,item_qty,item_ttl_price,item_tax_ttl,sale from saleproduct"))
-        Assert.Equal({"101|Sale|1|0|2|-2"}, ShopRows("select ladgerprdid,ladgertype,salepurauto,qtyplus,qtyminus,closingbal from ladger"))
+        Assert.Equal({"0|10080|1|9000|1080|1|9876543210|Asha|Order Confirmed"}, PosRows("select discount_total,grand_total,id,sub_total,tax_total,bill_id,cust_mobile,cust_name,ordertype from sale"))
+        Assert.Equal({"1|101|Runner|Shoes|1000|9|9000|1080|1"}, PosRows("select categorytype,prdid,item_name,categoryname,item_price,item_qty,item_ttl_price,item_tax_ttl,sale from saleproduct"))
+        Assert.Equal({"101|Sale|1|0|9|-9"}, ShopRows("select ladgerprdid,ladgertype,salepurauto,qtyplus,qtyminus,closingbal from ladger"))
         Dim pdf = Directory.GetFiles(Path.Combine(Folder, "Invoice")).Single()
         Assert.StartsWith("Sale Invoice_1_", Path.GetFileName(pdf))
         Assert.Empty(Lines())

@@ -48,9 +48,9 @@ Public Class SettingsTests
     <Fact>
     Public Sub PrinterSettingSavesThePaperSizeOfTheNextInvoice()
         ObjMain.mnuprintcom.PerformClick()
-        Assert.Equal("3", PrintCom.txtreceiptsize.Text)
+        Assert.Equal("3", PrintCom.cmbreceiptsize.Text)
         Assert.Equal("40", PrintCom.txtdiscountper.Text)
-        PrintCom.txtreceiptsize.Text = "2"
+        PrintCom.cmbreceiptsize.Text = "2"
         PrintCom.txtlmargin.Text = "0"
         Answer(DialogResult.OK)
         PrintCom.cmdsave.PerformClick()

@@ -22,6 +22,25 @@ Public Class ShopTests
     End Sub
 
     <Fact>
+    Public Sub OnANewShopTheListsOpenAndTabbingThroughThemAndTheirGridsEndsNothing()
+        ObjMain.mnuproduct.PerformClick()
+        ObjMain.mnuopeningstock.PerformClick()
+        ObjMain.mnusellreport.PerformClick()
+        ObjMain.mnupurchasedisplay.PerformClick()
+        Assert.Equal("0", MSellDisplay.lblqtytotal.Text)
+        Assert.Equal("0", MPurDisplay.lblqtytotal.Text)
+        For Each grid As DataGrid In {MProduct.dgproduct, OpenStock.dgopenstock, MSellDisplay.dgsell, MSellDisplay.dgsellproduct, MPurDisplay.dgpurchase, MPurDisplay.dgpurchaseproduct}
+            Dim form = grid.FindForm()
+            form.Activate()
+            grid.Focus()
+            For i = 1 To 25
+                Dim c = If(form.ActiveControl, form)
+                c.PreProcessMessage(Message.Create(c.Handle, &H100, New IntPtr(Keys.Tab), IntPtr.Zero))
+            Next
+        Next
+    End Sub
+
+    <Fact>
     Public Sub ItemMasterAddsLoadsSearchesDeletesAndExports()
         ObjMain.mnuproduct.PerformClick()
         Dim pm = MProduct
@@ -228,7 +247,7 @@ Public Class ShopTests
         pd.cmdexcel.PerformClick()
         Dim book = Exported("Purchase_")
         Assert.Equal("Bata Ltd", book.Worksheets("Sheet1").Range("D2").Value)
-        Assert.Equal("P100", book.Worksheets("Sheet2").Range("C2").Value)
+        Assert.Equal({1.0, "P100", "Bata"}, {book.Worksheets("Sheet2").Range("A2").Value, book.Worksheets("Sheet2").Range("B2").Value, book.Worksheets("Sheet2").Range("K2").Value})
     End Sub
 
     <Fact>
