@@ -361,6 +361,7 @@ Partial Public Class SellEntry
                 CreateLedgerEntry(itmcode, itmsrtname, qty, "Sale", myid, "Minus")
 
             Next
+            CreatePDF()
 
         Catch ex As Exception
             MsgBox(ex.Message & ex.Source, vbOKOnly, "Error in SaveInvoice")
@@ -369,7 +370,6 @@ Partial Public Class SellEntry
 
     Private Sub CreatePDFClearInfo()
         Try
-            CreatePDF()
             ClearCustDetails()
             dgvSellItems.Rows.Clear()
             txtp3discount.Clear()

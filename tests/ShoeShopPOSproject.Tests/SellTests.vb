@@ -205,6 +205,7 @@ Public Class SellTests
         Pay(False)
         Assert.Equal({"No Data"}, Answered)
         Assert.Empty(PosRows("select * from sale"))
+        Assert.Empty(Directory.GetFiles(Path.Combine(Folder, "Invoice")))
     End Sub
 
     <Fact>
