@@ -35,9 +35,9 @@ Public Class CurrentStock
     End Sub
 
     Private Sub cmdexcel_Click(sender As Object, e As EventArgs) Handles cmdexcel.Click
+        Dim xlapp As Excel.Application = Nothing
+        Dim xlWorkBook As Excel.Workbook = Nothing
         Try
-            Dim xlapp As Excel.Application
-            Dim xlWorkBook As Excel.Workbook
             Dim xlWorkSheet As Excel.Worksheet
             Dim misValue As Object = System.Reflection.Missing.Value
 
@@ -132,7 +132,11 @@ Public Class CurrentStock
             xlWorkSheet = xlWorkBook.Worksheets("Sheet1")
             xlWorkSheet.Activate()
         Catch ex As Exception
-
+            If dr2 IsNot Nothing Then dr2.Close()
+            If dr1 IsNot Nothing Then dr1.Close()
+            If xlWorkBook IsNot Nothing Then xlWorkBook.Close()
+            If xlapp IsNot Nothing Then xlapp.Quit()
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Export Error")
         End Try
     End Sub
 

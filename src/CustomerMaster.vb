@@ -38,6 +38,7 @@ Public Class CustomerMaster
         txtpincode.Enabled = enable
     End Sub
     Public Sub ClearText()
+        txtid.Clear()
         txtcustomername.Clear()
         txtcustomermobile.Clear()
         txtaddress.Clear()
@@ -276,7 +277,7 @@ Public Class CustomerMaster
             ' The row to delete is chosen by the hidden txtid, which is filled by a grid click or
             ' by the Activated lookup.
             scom1.Parameters.AddWithValue("@id", txtid.Text)
-            scom1.ExecuteReader()
+            scom1.ExecuteNonQuery()
             ClearText()
         Catch ex As Exception
             MsgBox(ex.Message, , "Delete Error")
@@ -287,10 +288,12 @@ Public Class CustomerMaster
     End Sub
     Private Sub dgcustomer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dgcustomer.Click
         Try
+            ' The id of an earlier row is cleared first, so a failed lookup leaves none to act on.
+            txtid.Clear()
             pos = dgcustomer.CurrentRowIndex
-            txtcustomername.Text = dgcustomer.Item(pos, 0)
-            txtcustomermobile.Text = dgcustomer.Item(pos, 1)
-            txtaddress.Text = dgcustomer.Item(pos, 2)
+            txtcustomername.Text = dgcustomer.Item(pos, 0).ToString
+            txtcustomermobile.Text = dgcustomer.Item(pos, 1).ToString
+            txtaddress.Text = dgcustomer.Item(pos, 2).ToString
             txtcity.Text = dgcustomer.Item(pos, 3).ToString
             txtstate.Text = dgcustomer.Item(pos, 4).ToString
             txtpincode.Text = dgcustomer.Item(pos, 5).ToString
@@ -323,6 +326,7 @@ Public Class CustomerMaster
 
     End Sub
     Private Sub cmdexcel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdexcel.Click
+        Dim xlap As New Excel.Application
         Try
             no = 1
             filename = "Customers_" & Now.Day & "-" & Now.Month.ToString & "-" & Now.Year
@@ -340,7 +344,6 @@ Public Class CustomerMaster
                 info = New System.IO.FileInfo(deskpath & "\" & filename & ".xls")
             End While
             filename = deskpath & "\" & filename & ".xls"
-            Dim xlap As New Excel.Application
             Dim opt As Object = Reflection.Missing.Value
             Dim wbkSource As Excel.Workbook = xlap.Workbooks.Add(Reflection.Missing.Value)
             Dim wksCurrent As Excel.Worksheet = wbkSource.Sheets("sheet1")
@@ -391,6 +394,9 @@ Public Class CustomerMaster
             wksCurrent = wbkSource.Worksheets("Sheet1")
             wksCurrent.Activate()
         Catch ex As Exception
+            If sdr1 IsNot Nothing Then sdr1.Close()
+            xlap.Quit()
+            MsgBox(ex.Message, , "Export Error")
         End Try
     End Sub
     Private Sub txtarea_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtaddress.Validated

@@ -45,7 +45,7 @@ Public Class EditPrice
         FillCategory()
     End Sub
 
-    Dim rtlprice As Single
+    Dim rtlprice As Double
     Private Sub cmdsave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdsave.Click
         Try
             ' The last grid row is the blank new-row placeholder, so stop one short of it; cell 0
@@ -60,7 +60,7 @@ Public Class EditPrice
                 scom1.ExecuteNonQuery()
             Next
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Save Error")
         End Try
     End Sub
     Private Sub cmbcategory_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbcategory.SelectedIndexChanged

@@ -42,11 +42,12 @@ Public Class ItemSequence
         Try
             'up
             scom1 = New SQLiteCommand("update product set seqid=0  where seqid=" & myseq - 1, scon)
-            scom1.ExecuteReader()
+            ' With no product above, nothing is swapped.
+            If scom1.ExecuteNonQuery() = 0 Then Exit Sub
             scom1 = New SQLiteCommand("update product set seqid=" & myseq - 1 & "  where seqid=" & myseq, scon)
-            scom1.ExecuteReader()
+            scom1.ExecuteNonQuery()
             scom1 = New SQLiteCommand("update product set seqid=" & myseq & "  where seqid=0", scon)
-            scom1.ExecuteReader()
+            scom1.ExecuteNonQuery()
             Showgrid()
             dgvitem.FirstDisplayedScrollingRowIndex = myseq
             ' Rows follow seqid order, so when seqids run 1, 2, 3 without gaps, seqid n sits at
@@ -76,13 +77,13 @@ Public Class ItemSequence
 
     Private Sub cmddown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmddown.Click
         Try
-            ' Same swap through 0, with the next seqid instead.
+            ' Same swap through 0, with the next seqid instead; the last product stays last.
             scom1 = New SQLiteCommand("update product set seqid=0  where seqid=" & myseq + 1, scon)
-            scom1.ExecuteReader()
+            If scom1.ExecuteNonQuery() = 0 Then Exit Sub
             scom1 = New SQLiteCommand("update product set seqid=" & myseq + 1 & "  where seqid=" & myseq, scon)
-            scom1.ExecuteReader()
+            scom1.ExecuteNonQuery()
             scom1 = New SQLiteCommand("update product set seqid=" & myseq & "  where seqid=0", scon)
-            scom1.ExecuteReader()
+            scom1.ExecuteNonQuery()
             Showgrid()
             dgvitem.FirstDisplayedScrollingRowIndex = myseq
             ' The moved product now has seqid myseq+1, at row myseq.

@@ -128,7 +128,9 @@ NextRec:
             Loop
             sdr1.Close()
         Catch ex As Exception
-
+            If sdr2 IsNot Nothing Then sdr2.Close()
+            If sdr1 IsNot Nothing Then sdr1.Close()
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Search Error")
         End Try
     End Sub
 
@@ -139,6 +141,7 @@ NextRec:
     End Sub
 
     Private Sub cmdexcel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdexcel.Click
+        Dim xlapp As New Microsoft.Office.Interop.Excel.Application
         Try
             no = 1
             ' Day and month are not zero-padded.
@@ -154,7 +157,6 @@ NextRec:
                 info = New FileInfo(deskpath & "\" & filename & ".xls")
             Loop
             filename = deskpath & "\" & filename & ".xls"
-            Dim xlapp As New Microsoft.Office.Interop.Excel.Application
             Dim missing As Object = System.Reflection.Missing.Value
             Dim xlbook As Microsoft.Office.Interop.Excel.Workbook = xlapp.Workbooks.Add
             ' This relies on the new workbook's default first sheet name.
@@ -200,7 +202,8 @@ NextRec:
             xlsheet = xlbook.Worksheets("Sheet1")
             xlsheet.Activate()
         Catch ex As Exception
-
+            xlapp.Quit()
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Export Error")
         End Try
 
     End Sub

@@ -19,8 +19,8 @@ Public Class MDIMain
     End Sub
 
     Private Sub MDIMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Any exception in Load is caught and dropped. The steps after the failing line, including
-        ' the defaults and the menu visibility, are then not applied.
+        ' An exception while the settings are read is shown, and the reader closed; the defaults
+        ' and the menu visibility below are applied all the same.
         Try
             ' flag is set first so that a close after any failure later in Load still reaches
             ' CloseApplication.
@@ -39,38 +39,38 @@ Public Class MDIMain
                 RMargin = dr1("rmargin")
             End If
             dr1.Close()
-            ' Zero counts as "not set" for each setting and is replaced by its default. For
-            ' example, a stored discountper of 0 gives DiscPer = 40, and a receiptsize of 0 gives
-            ' PrintPaperSize = 3. Any non-zero value, including a negative one, is kept as stored.
-            If MyLStyleId = 0 Then
-                MyLStyleId = 1
-            End If
-            If PrintPaperSize = 0 Then
-                PrintPaperSize = 3
-            End If
-            If DiscPer = 0 Then
-                DiscPer = 40
-            End If
-            If LMargin = 0 Then
-                LMargin = 5
-            End If
-            If RMargin = 0 Then
-                RMargin = 5
-            End If
-
-            ' Exactly one of Register and UnRegister is shown, matching the current registration
-            ' state.
-            If isRegisteredUser = True Then
-                mnuregister.Visible = False
-                mnuunregister.Visible = True
-            Else
-                mnuregister.Visible = True
-                mnuunregister.Visible = False
-            End If
-
         Catch ex As Exception
-
+            If dr1 IsNot Nothing Then dr1.Close()
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Settings Error")
         End Try
+        ' Zero counts as "not set" for each setting and is replaced by its default. For
+        ' example, a stored discountper of 0 gives DiscPer = 40, and a receiptsize of 0 gives
+        ' PrintPaperSize = 3. Any non-zero value, including a negative one, is kept as stored.
+        If MyLStyleId = 0 Then
+            MyLStyleId = 1
+        End If
+        If PrintPaperSize = 0 Then
+            PrintPaperSize = 3
+        End If
+        If DiscPer = 0 Then
+            DiscPer = 40
+        End If
+        If LMargin = 0 Then
+            LMargin = 5
+        End If
+        If RMargin = 0 Then
+            RMargin = 5
+        End If
+
+        ' Exactly one of Register and UnRegister is shown, matching the current registration
+        ' state.
+        If isRegisteredUser = True Then
+            mnuregister.Visible = False
+            mnuunregister.Visible = True
+        Else
+            mnuregister.Visible = True
+            mnuunregister.Visible = False
+        End If
     End Sub
 
     ''' <summary>

@@ -10,13 +10,14 @@ Public Class ManageDatabase
         Try
             str1 = AppPath & "\data\ShoeShop.mdb"
             ' Copy without overwrite raises an error when a file of this name already exists, and
-            ' the empty Catch then ends the click with no message.
+            ' the Catch then shows it.
             str2 = AppPath & "\BackupFolder\ShoeShop_" & System.DateTime.Now.ToString("dd_MM_yyyy_hh_mm_ss") & ".mdb"
             If System.IO.File.Exists(str1) = True Then
                 System.IO.File.Copy(str1, str2)
                 MessageBox.Show("Database Backup Completed", "BackUp", MessageBoxButtons.OK)
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "BackUp Error", MessageBoxButtons.OK)
         End Try
 
     End Sub
@@ -47,7 +48,7 @@ Public Class ManageDatabase
             ' Runs even when no file was copied.
             txtbrowse.Clear()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "ReStore Error", MessageBoxButtons.OK)
         End Try
 
     End Sub

@@ -82,11 +82,11 @@ Public Class OpeningStock
     End Sub
 
 
-    Private Sub CheckExist()
+    Private Sub CheckExist(ByVal code As String)
 
 
         com1 = New OleDbCommand("select * from openstock where prdid=? ", con)
-        com1.Parameters.AddWithValue("@prdid", txtitemcode.Text)
+        com1.Parameters.AddWithValue("@prdid", code)
         dr1 = com1.ExecuteReader
         If dr1.Read Then
             exist = True
@@ -102,7 +102,7 @@ Public Class OpeningStock
                 ' CheckExist only ever sets exist to True, so it must be reset here or an earlier
                 ' duplicate would block this save.
                 exist = False
-                CheckExist()
+                CheckExist(txtitemcode.Text)
                 If exist = True Then
                     GoTo SaveDone
                 End If
@@ -144,6 +144,7 @@ SaveDone:
     End Sub
 
     Private Sub cmdexcel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdexcel.Click
+        Dim app As New excel.Application
         Try
 
             no = 1
@@ -159,7 +160,6 @@ SaveDone:
                 info = New System.IO.FileInfo(deskpath & "\" & filename & ".xls")
             End While
             filename = deskpath & "\" & filename & ".xls"
-            Dim app As New excel.Application
             Dim misValue As Object = System.Reflection.Missing.Value
             Dim workbook As excel.Workbook = app.Workbooks.Add(System.Reflection.Missing.Value)
             Dim worksheet As excel.Worksheet = workbook.Sheets("sheet1")
@@ -199,7 +199,9 @@ SaveDone:
 
 
         Catch ex As Exception
-
+            If dr1 IsNot Nothing Then dr1.Close()
+            app.Quit()
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Export Error")
         End Try
     End Sub
 
@@ -232,23 +234,25 @@ SaveDone:
     End Sub
 
     Private Sub ReadExcel()
+        Dim app As New excel.Application
+        Dim workbook As excel.Workbook = Nothing
 
         Try
-            Dim app As New excel.Application
             Dim arr(16) As String
-            Dim workbook As excel.Workbook = app.Workbooks.Open(filename)
+            workbook = app.Workbooks.Open(filename)
 
             Dim worksheet As excel.Worksheet = workbook.Worksheets("Sheet1")
 
             k = 2
             ' Row 1 is the header. The import stops at the first row whose column A is empty, even
             ' if later rows have data.
-            While (worksheet.Range("A" & k).Value <> Nothing)
+            While (worksheet.Range("A" & k).Value IsNot Nothing)
                 j = 65
                 ' Reads columns A to H of the row into arr(0) to arr(7). Only the item code
-                ' (column B), item name (column G) and quantity (column H) are used.
+                ' (column B), item name (column G) and quantity (column H) are used. A cell
+                ' holding 0 keeps its 0.
                 For i = 1 To 8
-                    If (worksheet.Range(Chr(j) & k).Value <> Nothing) Then
+                    If (worksheet.Range(Chr(j) & k).Value IsNot Nothing) Then
                         arr(i - 1) = worksheet.Range(Chr(j) & k).Value
                     Else
                         arr(i - 1) = ""
@@ -258,6 +262,10 @@ SaveDone:
                 Next
                 k = k + 1
 
+                ' An item code that already has opening stock is refused, as Save refuses it.
+                exist = False
+                CheckExist(arr(1))
+                If exist = True Then Continue While
                 ' Each row gets its own id from FindNextNo before its insert, so ids follow the
                 ' sheet's row order.
                 myid = FindNextNo("openstock")
@@ -282,7 +290,10 @@ SaveDone:
             ShowGrid()
 
         Catch ex As Exception
-
+            If workbook IsNot Nothing Then workbook.Close()
+            If app IsNot Nothing Then app.Quit()
+            ' The caller reports the error instead of a finished import.
+            Throw
         End Try
 
     End Sub

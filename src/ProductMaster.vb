@@ -196,8 +196,8 @@ Public Class ProductMaster
             cmbcategory.Text = StrConv(cmbcategory.Text, 3)
             cmbsubcategory.Text = StrConv(cmbsubcategory.Text, 3)
             txtcolour.Text = StrConv(txtcolour.Text, 3)
-            ' With an empty item code neither the insert nor the update runs, yet the form is
-            ' still cleared and locked below, dropping what was typed.
+            ' With an empty item code neither the insert nor the update runs, and the form stays
+            ' as typed.
             If txtitemcode.Text <> "" Then
                 If context = "Add" Then
                     ' checkbarcode only ever sets flag2 to True, so it is reset before each call.
@@ -253,6 +253,9 @@ Public Class ProductMaster
                         Exit Sub
                     End If
                 End If
+            Else
+                MsgBox("Enter Item Code", , "No Item Code")
+                Exit Sub
             End If
             ClearText()
             EnableText(False)
@@ -269,7 +272,7 @@ Public Class ProductMaster
             ' Val gives 0 for empty or non-numeric text, so with no record loaded the delete is
             ' aimed at id 0. ShowGrid below runs even when the delete fails.
             com1.Parameters.AddWithValue("@id", Val(txtsrno.Text))
-            com1.ExecuteReader()
+            com1.ExecuteNonQuery()
             ClearText()
         Catch ex As Exception
             MsgBox(ex.Message, , "Delete Error")
@@ -343,6 +346,7 @@ Public Class ProductMaster
     End Sub
 
     Private Sub cmdexcel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdexcel.Click
+        Dim excelapp As New Excel.Application
         Try
             no = 1
             ' The name is Products_<day>-<month>-<year> with no zero padding. If that file exists,
@@ -358,7 +362,6 @@ Public Class ProductMaster
                 info = New System.IO.FileInfo(deskpath & "\" & filename & ".xls")
             Loop
             filename = deskpath & "\" & filename & ".xls"
-            Dim excelapp As New Excel.Application
             Dim o As Object = System.Reflection.Missing.Value
             Dim excelbook As Excel.Workbook = excelapp.Workbooks.Add(System.Reflection.Missing.Value)
             Dim excelsheet As Excel.Worksheet = CType(excelbook.Sheets("sheet1"), Excel.Worksheet)
@@ -394,11 +397,12 @@ Public Class ProductMaster
                 excelsheet.Range("J" & k).Value = dr1.Item("colour").ToString
                 excelsheet.Range("K" & k).Value = dr1.Item("details").ToString
                 ' Math.Round rounds halves to even: 1248.5 exports as 1248 and 1249.5 as 1250. GST
-                ' amount keeps one decimal; the other amounts become whole numbers.
-                excelsheet.Range("L" & k).Value = Math.Round(dr1.Item("baseamount"))
-                excelsheet.Range("M" & k).Value = Math.Round(dr1.Item("gst"))
-                excelsheet.Range("N" & k).Value = Math.Round(dr1.Item("gstamount"), 1)
-                excelsheet.Range("O" & k).Value = Math.Round(dr1.Item("totalbsp"))
+                ' amount keeps one decimal; the other amounts become whole numbers. An amount left
+                ' empty exports as 0.
+                excelsheet.Range("L" & k).Value = Math.Round(Val(dr1.Item("baseamount").ToString))
+                excelsheet.Range("M" & k).Value = Math.Round(Val(dr1.Item("gst").ToString))
+                excelsheet.Range("N" & k).Value = Math.Round(Val(dr1.Item("gstamount").ToString), 1)
+                excelsheet.Range("O" & k).Value = Math.Round(Val(dr1.Item("totalbsp").ToString))
                 k = k + 1
             End While
             dr1.Close()
@@ -417,6 +421,9 @@ Public Class ProductMaster
             excelsheet = excelbook.Worksheets("Sheet1")
             excelsheet.Activate()
         Catch ex As Exception
+            If dr1 IsNot Nothing Then dr1.Close()
+            excelapp.Quit()
+            MsgBox(ex.Message, , "Export Error")
         End Try
     End Sub
 
@@ -459,14 +466,13 @@ Public Class ProductMaster
             k = 2
             ' Rows are read from row 2 down to the first row whose column A is blank. Rows after a
             ' gap are not imported.
-            Do While excelsheet.Range("A" & k).Value <> Nothing
+            Do While excelsheet.Range("A" & k).Value IsNot Nothing
                 j = Asc("A")
                 ' Columns A to P fill data(0) to data(15). The letters come from Chr, so this
                 ' scheme reaches only as far as Z.
                 For i = 1 To 16
-                    ' Late-bound comparison treats Nothing as 0 or "", so a cell holding 0 or an
-                    ' empty string is read as blank here, and in column A it ends the import.
-                    If excelsheet.Range(Chr(j) & k).Value <> Nothing Then
+                    ' Only an empty cell (Nothing) is read as blank; a cell holding 0 keeps its 0.
+                    If excelsheet.Range(Chr(j) & k).Value IsNot Nothing Then
                         data(i - 1) = excelsheet.Range(Chr(j) & k).Value
                     Else
                         data(i - 1) = ""
@@ -493,7 +499,7 @@ Public Class ProductMaster
                 ' A row whose item code already exists is skipped after checkbarcode's message,
                 ' not updated.
                 If flag2 = False Then
-                    com1 = New OleDbCommand("insert into product values (?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,? ) ", con)
+                    com1 = New OleDbCommand("insert into product values (?,?,?,?,?,?,?,?,?,?,?,?,?,?,?) ", con)
                     com1.Parameters.AddWithValue("@p0", data(0))
                     com1.Parameters.AddWithValue("@p1", data(1))
                     com1.Parameters.AddWithValue("@p2", data(2))
@@ -509,7 +515,6 @@ Public Class ProductMaster
                     com1.Parameters.AddWithValue("@p12", data(12))
                     com1.Parameters.AddWithValue("@p13", data(13))
                     com1.Parameters.AddWithValue("@p14", data(14))
-                    com1.Parameters.AddWithValue("@p15", data(15))
                     com1.ExecuteNonQuery()
                 End If
             Loop
@@ -525,7 +530,7 @@ Public Class ProductMaster
     End Sub
 
     Private Sub cmdsample_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdsample.Click
-        Dim excelapp As New Excel.Application
+        Dim excelapp As Excel.Application
         excelapp = New Excel.Application
         excelapp.Visible = True
         filename = AppPath & "\Sample\1.xlsx"
@@ -608,7 +613,7 @@ Public Class ProductMaster
         End If
     End Sub
 
-    Private Sub txtdetails_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtdetails_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtdetails.TextChanged
         If sflag = True Then
             CreateQuery()
         End If

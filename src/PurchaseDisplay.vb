@@ -45,8 +45,8 @@ Public Class PurchaseDisplay
         txtitemname.AutoCompleteCustomSource = dc2
         Call FillItemCode(dc3)
         txtitemcode.AutoCompleteCustomSource = dc3
-        ' query is kept in a field because the export runs it again, so the workbook follows
-        ' whatever the grid last showed.
+        ' query is kept in a field so that a search can replace it; the export reads the
+        ' purchases whose ids the grid last showed.
         query = "select * from purchase order by id"
         ShowGrid()
         ShowGrid1()
@@ -163,6 +163,7 @@ Public Class PurchaseDisplay
 
     Dim info As System.IO.FileInfo
     Private Sub cmdexcel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdexcel.Click
+        Dim xlApp As New Microsoft.Office.Interop.Excel.ApplicationClass
         Try
             'Export to Excel
             no = 1
@@ -181,7 +182,6 @@ Public Class PurchaseDisplay
             filename = deskpath & "\" & filename & ".xls"
 
             'OPEN EXCEL
-            Dim xlApp As New Microsoft.Office.Interop.Excel.ApplicationClass
             Dim missValue As Object = System.Reflection.Missing.Value
             Dim xlWorkBook As Microsoft.Office.Interop.Excel.Workbook = xlApp.Workbooks.Add(missValue)
             Dim xlWorkSheet1 As Microsoft.Office.Interop.Excel.Worksheet = xlWorkBook.Sheets("sheet1")
@@ -200,8 +200,10 @@ Public Class PurchaseDisplay
             xlWorkSheet1.Range("J1").Value = "Total Amount"
 
             k = 2
-            ' The export reads from the database again rather than from the grid.
-            com1 = New OleDbCommand(query, con)
+            ' The export reads from the database again rather than from the grid: every column of
+            ' the purchases the grid shows, whichever query filled it.
+            FindSearchEntries()
+            com1 = New OleDbCommand("select * from purchase where id in (" & searchstr & ") order by id", con)
             dr1 = com1.ExecuteReader
             While dr1.Read
                 xlWorkSheet1.Range("A" & k).Value = dr1(0)
@@ -218,12 +220,11 @@ Public Class PurchaseDisplay
             End While
             dr1.Close()
 
-            With xlWorkSheet1.Range("A1", "I1")
+            With xlWorkSheet1.Range("A1", "J1")
                 .Font.Bold = True
                 .Font.Size = 12
             End With
 
-            FindSearchEntries()
             subquery = "Select * from purchaseproduct where purchase in (" & searchstr & ") order by id"
 
             ' The second argument is After, so the item sheet is placed after sheet1.
@@ -281,6 +282,9 @@ Public Class PurchaseDisplay
             xlWorkSheet1 = xlWorkBook.Worksheets("Sheet1")
             xlWorkSheet1.Activate()
         Catch ex As Exception
+            If dr1 IsNot Nothing Then dr1.Close()
+            xlApp.Quit()
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Export Error")
         End Try
     End Sub
 End Class

@@ -76,6 +76,8 @@ Public Class PurchaseEntry1
     End Sub
 
     Private Sub cmdpay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdpay.Click
+        Dim xlapp As New Excel.ApplicationClass
+        Dim xlbook As Excel.Workbook = Nothing
         Try
 
             qtytot = 0
@@ -96,9 +98,7 @@ Public Class PurchaseEntry1
             com1.Parameters.AddWithValue("@vendname", txtvendname.Text)
             com1.ExecuteNonQuery()
 
-            Dim xlapp As New Excel.ApplicationClass
             Dim arrcell(17) As String
-            Dim xlbook As Excel.Workbook
             Dim xlsheet As Excel.Worksheet
 
             xlbook = xlapp.Workbooks.Open(txtbrowse.Text)
@@ -108,12 +108,12 @@ Public Class PurchaseEntry1
 
             ' Row 1 is the header. Reading stops at the first row whose column A is empty, so rows
             ' after a blank one are never imported.
-            While xlsheet.Range("A" & CStr(k)).Value() <> Nothing
+            While xlsheet.Range("A" & CStr(k)).Value() IsNot Nothing
                 j = 65
                 ' This reads columns A to P, so arrcell(i - 1) holds column i and empty cells
-                ' become "".
+                ' become "". A cell holding 0 keeps its 0.
                 For i = 1 To 16
-                    If xlsheet.Range(Chr(j) & CStr(k)).Value() <> Nothing Then
+                    If xlsheet.Range(Chr(j) & CStr(k)).Value() IsNot Nothing Then
                         arrcell(i - 1) = CStr(xlsheet.Range(Chr(j) & CStr(k)).Value())
                     Else
                         arrcell(i - 1) = ""
@@ -153,7 +153,7 @@ Public Class PurchaseEntry1
                 myprodid = FindNextNoTrans("product")
                 ' OLE DB matches ? placeholders by position, not by name, so the order of the
                 ' AddWithValue calls below must follow the table's column order.
-                com1 = New OleDbCommand("insert into product values (" & myprodid & ",?,?,?,?,?,?,?,?,?,?," & baseamt & "," & gstper & "," & gstamt & ",?) ", con, trans)
+                com1 = New OleDbCommand("insert into product values (" & myprodid & ",?,?,?,?,?,?,?,?,?,?," & Conversion.Str(baseamt) & "," & gstper & "," & Conversion.Str(gstamt) & ",?) ", con, trans)
                 com1.Parameters.AddWithValue("@p1", arrcell(1))
                 com1.Parameters.AddWithValue("@p4", arrcell(4))
                 com1.Parameters.AddWithValue("@p6", arrcell(6))
@@ -170,7 +170,7 @@ Public Class PurchaseEntry1
                 mypurproductid = FindNextNoTrans("purchaseproduct")
                 ' Same positional rule: the parameter order must match the columns in this
                 ' statement, not the arrcell indexes.
-                com1 = New OleDbCommand("insert into purchaseproduct values (" & mypurproductid & "," & purinvno & ",?,?,?,?,?," & Val(arrcell(13)) & "," & Val(arrcell(14)) & "," & Val(arrcell(15)) & ",?,?) ", con, trans)
+                com1 = New OleDbCommand("insert into purchaseproduct values (" & mypurproductid & "," & purinvno & ",?,?,?,?,?," & Conversion.Str(Val(arrcell(13))) & "," & Conversion.Str(Val(arrcell(14))) & "," & Conversion.Str(Val(arrcell(15))) & ",?,?) ", con, trans)
                 com1.Parameters.AddWithValue("@p1", arrcell(1))
                 com1.Parameters.AddWithValue("@p9", arrcell(9))
                 com1.Parameters.AddWithValue("@p10", CDbl(arrcell(10)))
@@ -193,7 +193,7 @@ Public Class PurchaseEntry1
             xlapp = Nothing
 
             ' Totals are sums over the imported rows and are written only after the loop ends.
-            com1 = New OleDbCommand("update purchase set qtytotal=" & qtytot & ",pricetotal=" & pricetot & ",saleamttotal=" & saletot & ",puramttotal=" & purtot & ",gstamttotal=" & gsttot & ",tottotal=" & tottotal & " where id=" & purinvno, con, trans)
+            com1 = New OleDbCommand("update purchase set qtytotal=" & Conversion.Str(qtytot) & ",pricetotal=" & Conversion.Str(pricetot) & ",saleamttotal=" & Conversion.Str(saletot) & ",puramttotal=" & Conversion.Str(purtot) & ",gstamttotal=" & Conversion.Str(gsttot) & ",tottotal=" & Conversion.Str(tottotal) & " where id=" & purinvno, con, trans)
             com1.ExecuteNonQuery()
 
             trans.Commit()
@@ -204,6 +204,8 @@ Public Class PurchaseEntry1
             Call EnableButton(True)
         Catch ex As Exception
             trans.Rollback()
+            If xlbook IsNot Nothing Then xlbook.Close()
+            If xlapp IsNot Nothing Then xlapp.Quit()
             MsgBox(ex.Message & ex.Source & ex.StackTrace)
         End Try
     End Sub

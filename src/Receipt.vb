@@ -49,7 +49,7 @@ Public Class Receipt
         txtdate.Clear()
         ' This resets the picker to today, while txtdate stays empty until a date is picked or
         ' typed.
-        dtpdate.Text = Now.Date
+        dtpdate.Value = Now.Date
         txtamount.Clear()
         txtaccountname.Clear()
         txtaccountno.Clear()
@@ -76,8 +76,8 @@ Public Class Receipt
     Private Sub ShowGrid()
         Try
 
-            ' The grid reuses the query text set in Receipt_Load. Any error leaves the grid
-            ' cleared or partly filled, with no message.
+            ' The grid reuses the query text set in Receipt_Load. An error leaves the grid cleared
+            ' or partly filled, and is shown.
             DgvReceipt.Rows.Clear()
             scom1 = New SQLiteCommand(query, scon)
             sdr1 = scom1.ExecuteReader
@@ -99,6 +99,8 @@ Public Class Receipt
             End While
             sdr1.Close()
         Catch ex As Exception
+            If sdr1 IsNot Nothing Then sdr1.Close()
+            MsgBox(ex.Message, , "Show Grid Error")
         End Try
     End Sub
 
@@ -136,12 +138,19 @@ Public Class Receipt
         Try
 
 
+            ' The ledger entry that Save created is reversed before the receipt is deleted.
+            scom1 = New SQLiteCommand("select ladgercust_id,cust_name,amount from receipt where id=@id", scon)
+            scom1.Parameters.AddWithValue("@id", txtid.Text)
+            sdr1 = scom1.ExecuteReader()
+            If sdr1.Read Then
+                Dim rid As Integer = sdr1(0), rname As String = sdr1(1).ToString, ramount As Double = sdr1(2)
+                sdr1.Close()
+                CreateCustLedgerEntry(rid, rname, ramount, "Receipt--Delete", txtid.Text, "Minus", "")
+            End If
+            sdr1.Close()
             scom1 = New SQLiteCommand("delete from receipt where id=@id", scon)
             scom1.Parameters.AddWithValue("@id", txtid.Text)
-
-            ' The delete affects only the receipt table. This handler never touches the ledger
-            ' entry that Save created.
-            scom1.ExecuteReader()
+            scom1.ExecuteNonQuery()
 
             ClearText()
 
@@ -182,9 +191,13 @@ Public Class Receipt
 
             If Not txtid.Text = "" Then
                 If context = "Add" Then
-                    ' FindCustId returns 0 when no customer name matches, and the receipt is then
-                    ' stored with customer id 0.
+                    ' FindCustId returns 0 when no customer name matches, and such a receipt is
+                    ' refused.
                     custid = FindCustId(txtcustomername.Text)
+                    If custid = 0 Then
+                        MsgBox("Customer Not Found", , "Not Exist")
+                        Exit Sub
+                    End If
                     ' The values are positional, so their order must match the column order of the
                     ' receipt table exactly.
                     scom1 = New SQLiteCommand("insert into receipt values (@date,@custname," & _
@@ -278,8 +291,9 @@ Public Class Receipt
             myrecpt = DgvReceipt.Rows(e.RowIndex).Cells(0).Value
             recptdate = DgvReceipt.Rows(e.RowIndex).Cells(1).Value
             custid = DgvReceipt.Rows(e.RowIndex).Cells(2).Value
-            ' CreatePDF swallows its own errors, so fname is whatever path it last set.
+            ' CreatePDF shows its own errors and then leaves fname empty.
             CreatePDF()
+            If fname = "" Then Exit Sub
             ' read back the text of the receipt PDF just created
             Dim pdfReader = New PdfReader(fname)
             Dim sb = New System.Text.StringBuilder()
@@ -289,10 +303,10 @@ Public Class Receipt
             Next
             scom1 = New SQLiteCommand("select * from customer where id=" & custid, scon)
             sdr1 = scom1.ExecuteReader()
+            custmobile = ""
             While sdr1.Read
-                ' If several rows match, the last one wins. If none match, custmobile keeps the
-                ' value from the previous click.
-                custmobile = sdr1("cust_mobilenew")
+                ' If several rows match, the last one wins. If none match, custmobile stays empty.
+                custmobile = sdr1("cust_mobilenew").ToString
             End While
             sdr1.Close()
             Clipboard.SetDataObject(sb.ToString)
@@ -458,6 +472,8 @@ Public Class Receipt
             doc.Close()
             doc = Nothing
         Catch ex As Exception
+            fname = ""
+            MsgBox(ex.Message, , "Receipt PDF Error")
         End Try
 
     End Sub

@@ -41,6 +41,7 @@ Public Class SalesByDate
     Private Sub cmdsearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdsearch.Click
         Try
             dgvsales.Rows.Clear()
+            j = -1
             Dim s As String = txtdatefrom.Text
             ' e1 is an exclusive bound: the end date plus one day, kept as a string and converted
             ' back on each pass.
@@ -103,6 +104,9 @@ Public Class SalesByDate
             ' Rows start at index zero after the clear, so j + 1 is the number of days listed.
             lblcount.Text = CStr(j + 1) & " Records"
         Catch ex As Exception
+            If dr2 IsNot Nothing Then dr2.Close()
+            If dr1 IsNot Nothing Then dr1.Close()
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Search Error")
         End Try
     End Sub
 

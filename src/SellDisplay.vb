@@ -142,6 +142,7 @@ Public Class SellDisplay
     End Sub
 
     Private Sub cmdexcel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdexcel.Click
+        Dim oxls As New excel.Application
         Try
             no = 1
             filename = "Sell_" & Now.Day & "-" & Now.Month.ToString & "-" & Now.Year()
@@ -156,7 +157,6 @@ Public Class SellDisplay
                 info = New FileInfo(deskpath & "\" & filename & ".xls")
             End While
             filename = deskpath & "\" & filename & ".xls"
-            Dim oxls As New excel.Application
             Dim oWB As excel.Workbook
             Dim oSheet As excel.Worksheet
             Dim missingValue As Object
@@ -246,7 +246,9 @@ Public Class SellDisplay
             oSheet = oWB.Worksheets("Sheet1")
             oSheet.Activate()
         Catch ex As Exception
-
+            If dr1 IsNot Nothing Then dr1.Close()
+            oxls.Quit()
+            MsgBox(ex.Message, , "Export Error")
         End Try
     End Sub
 
@@ -274,9 +276,9 @@ Public Class SellDisplay
                 Loop
                 dr1.Close()
                 com1 = New OleDbCommand("delete from sale where invoiceid=" & myid, con)
-                com1.ExecuteReader()
+                com1.ExecuteNonQuery()
                 com1 = New OleDbCommand("delete from saleproduct where sale=" & myid, con)
-                com1.ExecuteReader()
+                com1.ExecuteNonQuery()
                 MsgBox("Record Deleted", MsgBoxStyle.OkOnly, "Delete Record")
             Catch ex As Exception
                 MsgBox(ex.Message, , "Delete Error")

@@ -146,8 +146,9 @@ Partial Public Class SellEntry
         Try
 
             ' Only quantity edits recompute the amount here. CalculateTotal then recomputes every
-            ' row anyway.
+            ' row anyway. A quantity that is not a number counts as 0.
             If e.ColumnIndex = 2 Then
+                dgvSellItems.Rows(e.RowIndex).Cells(2).Value = Val(dgvSellItems.Rows(e.RowIndex).Cells(2).Value)
                 dgvSellItems.Rows(e.RowIndex).Cells(3).Value = FormatNumber(dgvSellItems.Rows(e.RowIndex).Cells(1).Value * dgvSellItems.Rows(e.RowIndex).Cells(2).Value, 2)
             End If
 
@@ -195,6 +196,7 @@ Partial Public Class SellEntry
             lblsubtotal.Text = FormatNumber(subtot, 2)
             lbltax.Text = FormatNumber(taxtot, 2)
             dcharge = 0
+            lbldeliverycharge.Text = FormatNumber(dcharge, 2)
             If txtpaneldcharge.Text <> "" Then
                 Label20.Show()
                 lbldeliverycharge.Show()
@@ -226,6 +228,7 @@ Partial Public Class SellEntry
     Private Sub CalculateDiscount()
         Try
             disctot = 0
+            lbldiscount.Text = FormatNumber(disctot, 2)
 
             If rbp3per.Checked Then
                 If txtp3discount.Text <> "" Then
@@ -299,9 +302,9 @@ Partial Public Class SellEntry
 
     Private Sub SaveInvoice()
         Try
-            ' Saving is refused only when all four customer fields are blank and the grid has a
-            ' single row.
-            If txtcustname.Text = "" And txtcustmobile.Text = "" And cmbarea.Text = "" And cmbpincode.Text = "" And dgvSellItems.Rows.Count = 1 Then
+            ' Saving is refused while the grid has a single row, its new-row placeholder, whatever
+            ' the customer fields hold.
+            If dgvSellItems.Rows.Count = 1 Then
                 MsgBox("Select Customer and Enter Items", vbOKOnly, "No Data")
                 Exit Sub
             End If

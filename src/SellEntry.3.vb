@@ -260,8 +260,9 @@ Partial Public Class SellEntry
             mypara.Alignment = 1
             doc.Add(mypara)
 
-            ' Reads from sdr3, which must still be open and positioned on its first row.
-            If sdr3.Item("termscondition").ToString <> "" Then
+            ' Reads from sdr3, which must still be open and positioned on its first row; without
+            ' an appsetting row the footer is left out.
+            If sdr3.HasRows AndAlso sdr3.Item("termscondition").ToString <> "" Then
                 mypara = New iTextSharp.text.Paragraph("TERMS & CONDITIONS", New iTextSharp.text.Font(hdr_bill, 10))
                 mypara.Alignment = 0
                 doc.Add(mypara)
@@ -271,20 +272,20 @@ Partial Public Class SellEntry
             End If
             ' A blank spacer paragraph is added even when the section before or after it is empty.
             doc.Add(New iTextSharp.text.Paragraph(" "))
-            If sdr3.Item("bottomtagline").ToString <> "" Then
+            If sdr3.HasRows AndAlso sdr3.Item("bottomtagline").ToString <> "" Then
                 mypara = New iTextSharp.text.Paragraph(sdr3.Item("bottomtagline").ToString, New iTextSharp.text.Font(hdr_bill, 10))
                 mypara.Alignment = 0
                 doc.Add(mypara)
             End If
             doc.Add(New iTextSharp.text.Paragraph(" "))
-            If sdr3.Item("thanksline").ToString <> "" Then
+            If sdr3.HasRows AndAlso sdr3.Item("thanksline").ToString <> "" Then
                 mypara = New iTextSharp.text.Paragraph(sdr3.Item("thanksline").ToString, New iTextSharp.text.Font(hdr_bill, 10))
                 mypara.Alignment = 1
                 doc.Add(mypara)
             End If
-            sdr3.Close()
         End If
         sdr1.Close()
+        sdr3.Close()
 
         ' Closing the document writes out the PDF; nothing appears in the file before this.
         doc.Close()

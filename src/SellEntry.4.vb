@@ -250,8 +250,8 @@ Partial Public Class SellEntry
             pdfdoc.Add(paracurrent)
 
             ' sdr3 must still sit on the appsetting row read at the top, so it stays open across
-            ' the sale queries until the footer is written.
-            If Not sdr3!termscondition.ToString = "" Then
+            ' the sale queries until the footer is written; without that row there is no footer.
+            If sdr3.HasRows AndAlso Not sdr3!termscondition.ToString = "" Then
                 paracurrent = New Paragraph("TERMS & CONDITIONS", New Font(ftype1, 10))
                 paracurrent.Alignment = Element.ALIGN_LEFT
                 pdfdoc.Add(paracurrent)
@@ -262,20 +262,20 @@ Partial Public Class SellEntry
 
             End If
             pdfdoc.Add(New Paragraph(" "))
-            If Not sdr3!bottomtagline.ToString = "" Then
+            If sdr3.HasRows AndAlso Not sdr3!bottomtagline.ToString = "" Then
                 paracurrent = New Paragraph(sdr3!bottomtagline.ToString, New Font(ftype1, 10))
                 paracurrent.Alignment = Element.ALIGN_LEFT
                 pdfdoc.Add(paracurrent)
             End If
             pdfdoc.Add(New Paragraph(" "))
-            If Not sdr3!thanksline.ToString = "" Then
+            If sdr3.HasRows AndAlso Not sdr3!thanksline.ToString = "" Then
                 paracurrent = New Paragraph(sdr3!thanksline.ToString, New Font(ftype1, 10))
                 paracurrent.Alignment = Element.ALIGN_CENTER
                 pdfdoc.Add(paracurrent)
             End If
-            sdr3.Close()
         End If
         sdr1.Close()
+        sdr3.Close()
         pdfdoc.Close()
         pdfdoc = Nothing
     End Sub
@@ -329,7 +329,7 @@ Partial Public Class SellEntry
             If input = vbYes Then Process.Start(name)
 
         Catch ex2 As Exception
-
+            MsgBox(ex2.Message, vbOKOnly, "Error in CreatePDF")
         End Try
 
     End Sub

@@ -63,10 +63,14 @@ Partial Public Class SellEntry
                     ' The caption is drawn on the source image at y = 165 before it is put in the
                     ' tile. Under StretchImage its place scales with the image, and style 3 tiles
                     ' get no caption.
-                    g.DrawString(txt, New Font("Tahoma", 14), New SolidBrush(Color.Blue), 5, 165) 'Graphic
-                    g.Dispose()
+                    Using f As New Font("Tahoma", 14), b As New SolidBrush(Color.Blue)
+                        g.DrawString(txt, f, b, 5, 165) 'Graphic
+                    End Using
                 End If
+                g.Dispose()
+                ' The tile keeps a copy, so the source image and its file are released.
                 pic.Image = New Bitmap(img)
+                img.Dispose()
                 i = i + 1
                 PanelItems.Controls.Add(pic)
                 If MyRStyleId = 1 Then
@@ -95,7 +99,7 @@ Partial Public Class SellEntry
             Loop
             sdr1.Close()
         Catch ex As Exception
-
+            If sdr1 IsNot Nothing Then sdr1.Close()
         End Try
 
     End Sub
@@ -133,9 +137,12 @@ Partial Public Class SellEntry
                 txt = sdr1("prdshortname") & vbCrLf & FormatNumber(sdr1("prdretailprice"), 2) & " @ " & sdr1("base") & " " & FindUnit(sdr1("baseunittype")) 'str
 
                 pic.Name = (txt)
-                g.DrawString(txt, New Font("Tahoma", 14), New SolidBrush(Color.Blue), 5, 165) 'Graphic
+                Using f As New Font("Tahoma", 14), b As New SolidBrush(Color.Blue)
+                    g.DrawString(txt, f, b, 5, 165) 'Graphic
+                End Using
                 g.Dispose()
                 pic.Image = New Bitmap(img)
+                img.Dispose()
                 i = i + 1
                 PanelItems.Controls.Add(pic)
                 lft = lft + 200 + 10
@@ -146,15 +153,16 @@ Partial Public Class SellEntry
             Loop
             sdr1.Close()
         Catch ex As Exception
-
+            If sdr1 IsNot Nothing Then sdr1.Close()
         End Try
     End Sub
     Private Sub cmdpcancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdpcancel.Click
         Panel1.Hide()
     End Sub
     Private Sub cmdpadd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdpadd.Click
-        ' The typed quantity is turned into a number and checked for zero in CheckSaleItemEntry.
-        qty = txtpqty.Text
+        ' The typed quantity is turned into a number and checked for zero in CheckSaleItemEntry;
+        ' empty or non-numeric text gives 0.
+        qty = Val(txtpqty.Text)
         CheckSaleItemEntry()
         Panel1.Hide()
     End Sub

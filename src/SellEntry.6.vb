@@ -307,6 +307,7 @@ Partial Public Class SellEntry
             s = s & (iTextSharp.text.pdf.parser.PdfTextExtractor.GetTextFromPage(pdfReader, pageNum))
 
         Next
+        pdfReader.Close()
         MessageBox.Show(s)
     End Sub
 

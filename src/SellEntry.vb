@@ -31,10 +31,11 @@ Partial Public Class SellEntry
     End Sub
 
     ''' <summary>
-    ''' The rows are added to dc without clearing it first, so entries already in the collection
-    ''' stay and a repeat call adds the same names again.
+    ''' dc is cleared before the rows are added, so a repeat call does not add the same names again.
+    ''' The other Fill methods below do the same.
     ''' </summary>
     Public Sub FillCustName(ByVal dc As AutoCompleteStringCollection)
+        dc.Clear()
         Dim ds As New DataSet
         Dim da As New SQLite.SQLiteDataAdapter("select cust_namenew from customer order by cust_namenew", scon)
         da.Fill(ds)
@@ -45,6 +46,7 @@ Partial Public Class SellEntry
         Next
     End Sub
     Public Sub FillItemName(ByVal dc As AutoCompleteStringCollection)
+        dc.Clear()
         Dim ds As New DataSet
         Dim da As New SQLite.SQLiteDataAdapter("select prdshortname from product order by prdshortname", scon)
         da.Fill(ds)
@@ -55,6 +57,7 @@ Partial Public Class SellEntry
         Next
     End Sub
     Public Sub FillItemCode(ByVal dc As AutoCompleteStringCollection)
+        dc.Clear()
         Dim ds As New DataSet
         Dim da As New SQLite.SQLiteDataAdapter("select prdid from product order by prdid", scon)
         da.Fill(ds)
@@ -66,6 +69,7 @@ Partial Public Class SellEntry
     End Sub
 
     Public Sub FillCustMobile(ByVal dc As AutoCompleteStringCollection)
+        dc.Clear()
         Dim ds As New DataSet
         Dim da As New SQLite.SQLiteDataAdapter("select cust_mobilenew from customer order by cust_mobilenew", scon)
         da.Fill(ds)
@@ -90,7 +94,8 @@ Partial Public Class SellEntry
             FillCustMobile(dc2)
             txtcustmobile.AutoCompleteCustomSource = dc2
 
-            cmbordertype.SelectedIndex = 1
+            ' The order type the user picked is kept; only an unset one takes the default.
+            If cmbordertype.SelectedIndex = -1 Then cmbordertype.SelectedIndex = 1
             FillItemName(dc3)
             txtitemname.AutoCompleteCustomSource = dc3
             FillItemCode(dc4)
@@ -137,7 +142,7 @@ Partial Public Class SellEntry
 
     ''' <summary>
     ''' The panels and labels are hidden first, so they stay hidden even if a later step throws. The
-    ''' empty Catch then skips every remaining step without any message.
+    ''' Catch then skips every remaining step and shows the error.
     ''' </summary>
     Private Sub SellEntry_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
@@ -187,7 +192,7 @@ Partial Public Class SellEntry
             FillItems()
             SellLeftStyle()
         Catch ex As Exception
-
+            MsgBox(ex.Message, vbOKOnly, "Error in Load")
 
         End Try
 

@@ -30,6 +30,7 @@ Public Class StockAdjustment
     ''' </summary>
     Private Sub CreateStockData()
         dgvstockmanage.Rows.Clear()
+        j = -1
         com1 = New OleDbCommand("select * from openstock order by id", con)
         dr1 = com1.ExecuteReader
         While (dr1.Read = True)
@@ -40,7 +41,7 @@ Public Class StockAdjustment
         End While
         dr1.Close()
         ' The count is the last added row index plus one. For example, three rows leave j at 2, so
-        ' the label shows "3 Records".
+        ' the label shows "3 Records"; no rows leave j at -1.
         lblcount.Text = (j + 1) & " Records"
     End Sub
 
@@ -92,7 +93,8 @@ Public Class StockAdjustment
             End While
             dr1.Close()
         Catch ex As Exception
-
+            If dr1 IsNot Nothing Then dr1.Close()
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Ledger Error")
         End Try
     End Sub
 

@@ -25,7 +25,7 @@ Public Class TodaySaleByCat
             ' With no appsetting row, curstr stays Nothing and the amounts are shown with only a
             ' leading space.
             If sdr1.Read Then
-                curstr = sdr1(0)
+                curstr = sdr1(0).ToString
             End If
 
             sdr1.Close()
@@ -39,6 +39,7 @@ Public Class TodaySaleByCat
             totquery = "select sum(sub_total),sum(tax_total),sum(grand_total),sum(discount_total) from sale where payment_date='" & datestr & "' "
             CreateSalesGrid()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Error in Load")
         End Try
     End Sub
     Private Sub CreateSalesGrid()
@@ -87,11 +88,15 @@ Public Class TodaySaleByCat
             sdr2.Close()
 
         Catch ex As Exception
-
+            If sdr1 IsNot Nothing Then sdr1.Close()
+            If sdr2 IsNot Nothing Then sdr2.Close()
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Show Grid Error")
         End Try
     End Sub
 
     Private Sub cmdexcel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdexcel.Click
+        ' Start Excel and get Application object.
+        Dim oExcel As New Excel.Application
         Try
 
             no = 1
@@ -109,9 +114,6 @@ Public Class TodaySaleByCat
             End While
             filename = deskpath & "\" & filename & ".xls"
             Dim oMissing As Object = System.Reflection.Missing.Value
-            ' Start Excel and get Application object.
-            Dim oExcel As Excel.Application
-            oExcel = New Excel.Application
 
             ' Get a new workbook.
             Dim oBook As Excel.Workbook
@@ -159,7 +161,7 @@ Public Class TodaySaleByCat
             oRng.Font.Size = 12
 
             ' Save the workbook and quit Excel.
-            oRng = oSheet.Range("A" & (k - 4), "B" & k)
+            oRng = oSheet.Range("A" & (k - 3), "B" & k)
             oRng.Font.Bold = True
             oRng.Font.Size = 12
 
@@ -182,7 +184,8 @@ Public Class TodaySaleByCat
             oSheet.Activate()
 
         Catch ex As Exception
-
+            oExcel.Quit()
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Export Error")
         End Try
     End Sub
 

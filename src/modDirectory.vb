@@ -3,5 +3,5 @@ Module modDirectory
 ''' <summary>
 ''' ANSI entry point: the path is marshalled as an ANSI string.
 ''' </summary>
-Declare Function SetCurrentDirectory Lib "kernel32" Alias "SetCurrentDirectoryA" (ByVal lpPathName As String) As Long
+Declare Function SetCurrentDirectory Lib "kernel32" Alias "SetCurrentDirectoryA" (ByVal lpPathName As String) As Integer
 End Module

@@ -37,9 +37,11 @@ Public Class SellTests
         Return se.dgvSellItems.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(0).Value & "|" & r.Cells(1).Value & "|" & r.Cells(2).Value & "|" & r.Cells(3).Value)).ToList()
     End Function
 
+    ''' <summary>Pays the bill; the box that tells the invoice could not be printed here is answered.</summary>
     Private Sub Pay(ByVal credit As Boolean)
         se.cmdpay.PerformClick()
         If credit Then se.rbcredit.Checked = True
+        Answer(DialogResult.OK)
         se.cmbpanelpayok.PerformClick()
     End Sub
 
@@ -50,6 +52,16 @@ Public Class SellTests
         Assert.Equal(200, Tile(1).Width)
         CType(se.PanelCategory.Controls("Care"), Button).PerformClick()
         Assert.Equal({"2", "3"}, se.PanelItems.Controls.Cast(Of Control).Select(Function(c) c.Name))
+    End Sub
+
+    <Fact>
+    Public Sub ComingBackToTheFormKeepsTheListsAndTheChosenOrderType()
+        se.cmbordertype.SelectedIndex = 3
+        Raise(se, "SellEntry_Activated")
+        Raise(se, "SellEntry_Activated")
+        Assert.Equal(3, se.cmbordertype.SelectedIndex)
+        Assert.Equal(1, se.txtcustname.AutoCompleteCustomSource.Count)
+        Assert.Equal(4, se.txtitemcode.AutoCompleteCustomSource.Count)
     End Sub
 
     <Fact>
@@ -68,6 +80,10 @@ Public Class SellTests
         Assert.True(se.panelmanual.Visible)
         se.btnkg2.PerformClick()
         Assert.Equal({"Runner|1,000.00|2.00|2,000.00", "Custom|750.00|1.00|750.00", "Polish|200.00|2.50|500.00", "Laces|50.00|2.00|100.00"}, Lines())
+        ' An empty quantity adds nothing.
+        se.txtpqty.Text = ""
+        se.cmdpadd.PerformClick()
+        Assert.Equal(4, Lines().Count)
     End Sub
 
     <Fact>
@@ -130,6 +146,22 @@ Public Class SellTests
         se.cmdp3save.PerformClick()
         Assert.Equal("303.33", se.lbldiscount.Text)
         Assert.Equal("3,104.00", se.lbltotal.Text)
+
+        ' Clearing the discount and the delivery charge clears what would be saved.
+        se.cmddiscount.PerformClick()
+        se.cmdp3save.PerformClick()
+        se.cmddcharge.PerformClick()
+        se.txtpaneldcharge.Clear()
+        se.cmdpaneldok.PerformClick()
+        Assert.Equal("0.00", se.lbldiscount.Text)
+        Assert.Equal("0.00", se.lbldeliverycharge.Text)
+        Assert.Equal("3,357.00", se.lbltotal.Text)
+
+        ' A quantity that is not a number counts as 0, and the totals follow it.
+        se.dgvSellItems.Rows(0).Cells(2).Value = "three"
+        Raise(se, "dgvSellItems_CellEndEdit", New DataGridViewCellEventArgs(2, 0))
+        Assert.Equal("Runner|900.00|0|0.00", Lines()(0))
+        Assert.Equal("333.00", se.lbltotal.Text)
     End Sub
 
     <Fact>
@@ -179,6 +211,39 @@ Public Class SellTests
         Raise(cm, "dgcustomer_Click")
         cm.cmddelete.PerformClick()
         Assert.Equal({"Asha"}, PosRows("select cust_namenew from customer"))
+
+        ' After a save clears the form, Edit has no customer to overwrite.
+        cm.dgcustomer.CurrentRowIndex = 0
+        Raise(cm, "dgcustomer_Click")
+        cm.cmdedit.PerformClick()
+        cm.cmdsave.PerformClick()
+        cm.cmdedit.PerformClick()
+        cm.txtcustomername.Text = "ravi"
+        cm.cmdsave.PerformClick()
+        Assert.Equal({"Asha"}, PosRows("select cust_namenew from customer"))
+    End Sub
+
+    <Fact>
+    Public Sub AReceiptForAnUnknownCustomerIsRefused()
+        ObjMain.mnureceipt.PerformClick()
+        CustReceipt.cmdadd.PerformClick()
+        CustReceipt.txtcustomername.Text = "nobody"
+        CustReceipt.txtamount.Text = "100"
+        Answer(DialogResult.OK)
+        CustReceipt.cmdsave.PerformClick()
+        Assert.Equal({"Not Exist"}, Answered)
+        Assert.Empty(PosRows("select * from receipt"))
+        Assert.Empty(PosRows("select * from cashladger"))
+    End Sub
+
+    <Fact>
+    Public Sub EditPriceTellsOfAPriceThatIsNotANumber()
+        ObjMain.mnueditprice.PerformClick()
+        EditProductPrice.cmbcategory.SelectedItem = "Shoes"
+        EditProductPrice.dgvitem.Rows(0).Cells(2).Value = "cheap"
+        Answer(DialogResult.OK)
+        EditProductPrice.cmdsave.PerformClick()
+        Assert.Equal({"Save Error"}, Answered)
     End Sub
 
     <Fact>
@@ -190,6 +255,8 @@ Public Class SellTests
             ClickControl(Tile(1))
         Next
         Pay(False)
+        ' No program here prints a PDF, and the invoice says so.
+        Assert.Equal({"Error in CreatePDF"}, Answered)
         Assert.Equal({"0|10080|1|9000|1080|1|9876543210|Asha|Order Confirmed"}, PosRows("select discount_total,grand_total,id,sub_total,tax_total,bill_id,cust_mobile,cust_name,ordertype from sale"))
         Assert.Equal({"1|101|Runner|Shoes|1000|9|9000|1080|1"}, PosRows("select categorytype,prdid,item_name,categoryname,item_price,item_qty,item_ttl_price,item_tax_ttl,sale from saleproduct"))
         Assert.Equal({"101|Sale|1|0|9|-9"}, ShopRows("select ladgerprdid,ladgertype,salepurauto,qtyplus,qtyminus,closingbal from ladger"))
@@ -201,9 +268,10 @@ Public Class SellTests
 
     <Fact>
     Public Sub AnEmptyBillIsRefused()
-        Answer(DialogResult.OK)
         Pay(False)
-        Assert.Equal({"No Data"}, Answered)
+        se.txtcustname.Text = "Asha"
+        Pay(False)
+        Assert.Equal({"No Data", "No Data"}, Answered)
         Assert.Empty(PosRows("select * from sale"))
         Assert.Empty(Directory.GetFiles(Path.Combine(Folder, "Invoice")))
     End Sub
@@ -219,6 +287,7 @@ Public Class SellTests
             se.cmdpay.PerformClick()
             se.rbcredit.Checked = True
             Assert.Equal("Ledger Balance : " & If(bill = 1, 0, -100), se.lblbalance.Text)
+            Answer(DialogResult.OK)
             se.cmbpanelpayok.PerformClick()
         Next
         Assert.Equal({"Sell|1|0|100|-100", "Sell|2|-100|200|-300"}, PosRows("select ladgertype,ref,openingbal,amtminus,closingbal from cashladger where custid=1 order by id"))

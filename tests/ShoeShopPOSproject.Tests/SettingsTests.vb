@@ -17,6 +17,7 @@ Public Class SettingsTests
         Raise(MSellEntry, "txtitemcode_LostFocus")
         MSellEntry.txtcustname.Text = "Asha"
         MSellEntry.cmdpay.PerformClick()
+        Answer(DialogResult.OK)
         MSellEntry.cmbpanelpayok.PerformClick()
         Return New iTextSharp.text.pdf.PdfReader(Directory.GetFiles(Path.Combine(Folder, "Invoice")).Single())
     End Function

@@ -70,12 +70,34 @@ Public Class ShopTests
         pm.cmddelete.PerformClick()
         Assert.Equal({"P200"}, ShopRows("select prdid from product"))
 
+        ' An item saved without amounts exports them as 0.
+        Shop("insert into product (id, prdid, itemname) values (3, 'P300', 'Laces')")
         pm.cmdexcel.PerformClick()
         Dim sheet = Exported("Products_").Worksheets("Sheet1")
         Assert.Equal("P200", sheet.Range("B2").Value)
         Assert.Equal(1120.0, sheet.Range("O2").Value)
+        Assert.Equal(0.0, sheet.Range("O3").Value)
 
         pm.cmdsample.PerformClick()
+
+        Dim file = Me.Sheet("items", New Object() {5, "p500", "derby", "6403", "derby shoe", "bata", "formal", "men", "8", "brown", "", 900, 12, 108, 1008})
+        Answer(DialogResult.OK, Sub() pm.OpenFileDialog1.FileName = file)
+        Answer(DialogResult.OK)
+        Raise(pm, "cmdimport_Click")
+        Assert.Equal("Import", Answered.Last())
+        Assert.Equal({"P500|Derby|Derby Shoe|Bata|1008"}, ShopRows("select prdid,productname,itemname,brand,totalbsp from product where id=5"))
+    End Sub
+
+    <Fact>
+    Public Sub ItemMasterKeepsANewItemWithoutItemCode()
+        ObjMain.mnuproduct.PerformClick()
+        MProduct.cmdadd.PerformClick()
+        MProduct.txtitemname.Text = "Oxford Shoe"
+        Answer(DialogResult.OK)
+        MProduct.cmdsave.PerformClick()
+        Assert.Equal({"No Item Code"}, Answered)
+        Assert.Equal("Oxford Shoe", MProduct.txtitemname.Text)
+        Assert.Equal({"0"}, ShopRows("select count(*) from product"))
     End Sub
 
     <Fact>
@@ -94,7 +116,7 @@ Public Class ShopTests
     Public Sub PurchaseEntrySavesThePurchaseItsItemsAndTheirStock()
         Dim file = Sheet("purchase",
             New Object() {"Bata", "P100", "Formal", "Men", "Oxford", "9", "6403", "Black", "Leather", "Oxford Shoe", 5, 1000, 1200, 900, 100, 1000},
-            New Object() {"Bata", "P200", "Formal", "Men", "Derby", "8", "6403", "Brown", "Leather", "Derby Shoe", 3, 500, 600, 450, 50, 500})
+            New Object() {"Bata", "P200", "Formal", "Men", "Derby", "8", "6403", "Brown", "Leather", "Derby Shoe", 3, 0, 600, 450, 50, 500})
         ObjMain.mnupurchaseentry.PerformClick()
         MPurEntry.cmdadd.PerformClick()
         Assert.Equal("1", MPurEntry.txtinvno.Text)
@@ -104,9 +126,9 @@ Public Class ShopTests
         Answer(DialogResult.OK)
         MPurEntry.cmdpay.PerformClick()
         Assert.Equal({"Save"}, Answered)
-        Assert.Equal({"1|1|01/12/2026|Bata Ltd|8|1500|1800|1350|150|1500"}, ShopRows("select * from purchase"))
+        Assert.Equal({"1|1|01/12/2026|Bata Ltd|8|1000|1800|1350|150|1500"}, ShopRows("select * from purchase"))
         Assert.Equal({"P100|Oxford Shoe|Bata|1200|18", "P200|Derby Shoe|Bata|600|12"}, ShopRows("select prdid,itemname,brand,totalbsp,gst from product order by id"))
-        Assert.Equal({"1|P100|5|1000", "1|P200|3|500"}, ShopRows("select purchase,prdid,qty,itemprice from purchaseproduct order by id"))
+        Assert.Equal({"1|P100|5|1000", "1|P200|3|0"}, ShopRows("select purchase,prdid,qty,itemprice from purchaseproduct order by id"))
         Assert.Equal({"P100|Purchase|1|0|5|5", "P200|Purchase|1|0|3|3"}, ShopRows("select ladgerprdid,ladgertype,salepurauto,openingbal,qtyplus,closingbal from ladger order by id"))
         Assert.Equal({"P100|5", "P200|3"}, ShopRows("select prdid,closingbalance from openstock order by id"))
     End Sub
@@ -148,13 +170,25 @@ Public Class ShopTests
         OpenStock.cmdexcel.PerformClick()
         Assert.Equal("P100", Exported("OpeningStock").Worksheets("Sheet1").Range("A2").Value)
 
-        Dim file = Sheet("opening", New Object() {1, "P200", "", "", "", "", "Derby Shoe", 4})
+        ' The twin P100 is refused as Save refuses it; a quantity of 0 is imported as 0.
+        Dim file = Sheet("opening", New Object() {1, "P200", "", "", "", "", "Derby Shoe", 4}, New Object() {2, "P100", "", "", "", "", "Oxford Shoe", 9}, New Object() {3, "P300", "", "", "", "", "Laces", 0})
+        Answer(DialogResult.OK, Sub() OpenStock.OpenFileDialog1.FileName = file)
+        Answer(DialogResult.OK)
+        Answer(DialogResult.OK)
+        OpenStock.cmdimport.PerformClick()
+        Assert.Equal({"Exist", "Open", "Exist", "Import"}, Answered)
+        Assert.Equal({"P100|7", "P200|4", "P300|0"}, ShopRows("select prdid,closingbalance from openstock order by id"))
+        Assert.Equal({"P200|Opening|4|4"}, ShopRows("select ladgerprdid,ladgertype,qtyplus,closingbal from ladger where ladgerprdid='P200'"))
+    End Sub
+
+    <Fact>
+    Public Sub OpeningEntryTellsOfARowItCannotImport()
+        Dim file = Sheet("opening", New Object() {1, "P400", "", "", "", "", "Boot", "many"})
+        ObjMain.mnuopeningstock.PerformClick()
         Answer(DialogResult.OK, Sub() OpenStock.OpenFileDialog1.FileName = file)
         Answer(DialogResult.OK)
         OpenStock.cmdimport.PerformClick()
-        Assert.Equal({"Exist", "Open", "Import"}, Answered)
-        Assert.Equal({"P100|7", "P200|4"}, ShopRows("select prdid,closingbalance from openstock order by id"))
-        Assert.Equal({"P200|Opening|4|4"}, ShopRows("select ladgerprdid,ladgertype,qtyplus,closingbal from ladger where ladgerprdid='P200'"))
+        Assert.Equal({"Open", "Error in Import Click"}, Answered)
     End Sub
 
     <Fact>
@@ -266,6 +300,10 @@ Public Class ShopTests
         Assert.Equal(CStr(Today) & "|135.0|3|0.0|15.0|150.0|100.0|50.0", row(2))
         sb.cmdexcel.PerformClick()
         Assert.Equal(150.0, Val(Exported("SalesTotalByDate").Worksheets("Sheet1").Range("F4").Value))
+        sb.txtdateto.Text = ""
+        Answer(DialogResult.OK)
+        sb.cmdsearch.PerformClick()
+        Assert.Equal({"Search Error"}, Answered)
     End Sub
 
     <Fact>
@@ -280,6 +318,11 @@ Public Class ShopTests
         Answer(DialogResult.OK)
         DatabaseSetting.cmdrestore.PerformClick()
         Assert.Equal({"P100"}, ShopRows("select prdid from product"))
+        ' A backup that cannot be written is told.
+        Directory.Delete(Path.Combine(Folder, "BackupFolder"), True)
+        Answer(DialogResult.OK)
+        DatabaseSetting.cmdbackup.PerformClick()
+        Assert.Equal("BackUp Error", Answered.Last())
     End Sub
 
     <Fact>

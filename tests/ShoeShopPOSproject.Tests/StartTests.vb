@@ -25,4 +25,16 @@ Public Class StartTests
         Assert.Equal(5.0, LMargin)
         Assert.Equal(5.0, RMargin)
     End Sub
+
+    <Fact>
+    Public Sub ASettingThatCannotBeReadIsShownAndTheDefaultsAndMenusStillApply()
+        Shop("update settings set receiptsize=null")
+        PrintPaperSize = 0
+        Answer(DialogResult.OK)
+        ObjMain.Show()
+        Assert.Equal({"Settings Error"}, Answered)
+        Assert.Equal(3, PrintPaperSize)
+        Assert.True(ObjMain.mnuregister.Visible)
+        Assert.False(ObjMain.mnuunregister.Visible)
+    End Sub
 End Class
