@@ -50,7 +50,8 @@ Partial Public Class SellEntry
                 pic.SizeMode = PictureBoxSizeMode.StretchImage
                 pic.BorderStyle = BorderStyle.FixedSingle
                 picstr = (imagedir & sdr1("prdimage"))
-                img = Image.FromFile(picstr)
+                ' A picture that is missing gives a blank tile, and the tiles after it still show.
+                img = If(IO.File.Exists(picstr), Image.FromFile(picstr), New Bitmap(240, 240))
                 g = Graphics.FromImage(img)
                 ' The caption is the short name, then on a second line the price to 2 decimals,
                 ' "@", the base and the unit.
@@ -132,7 +133,8 @@ Partial Public Class SellEntry
                 pic.SizeMode = PictureBoxSizeMode.CenterImage
                 pic.BorderStyle = BorderStyle.FixedSingle
                 picstr = (imagedir & sdr1("prdimage"))
-                img = Image.FromFile(picstr)
+                ' A picture that is missing gives a blank tile, and the tiles after it still show.
+                img = If(IO.File.Exists(picstr), Image.FromFile(picstr), New Bitmap(240, 240))
                 g = Graphics.FromImage(img)
                 txt = sdr1("prdshortname") & vbCrLf & FormatNumber(sdr1("prdretailprice"), 2) & " @ " & sdr1("base") & " " & FindUnit(sdr1("baseunittype")) 'str
 

@@ -52,6 +52,10 @@ Public Class SellTests
         Assert.Equal(200, Tile(1).Width)
         CType(se.PanelCategory.Controls("Care"), Button).PerformClick()
         Assert.Equal({"2", "3"}, se.PanelItems.Controls.Cast(Of Control).Select(Function(c) c.Name))
+        ' An item whose picture is missing gets a blank tile, and the items after it still show.
+        Pos("insert into product values (5,105,'Boot','Boot',3000,1,1,1,0,'0','no',0,'/nowhere/boot.png')")
+        CType(se.PanelCategory.Controls("Shoes"), Button).PerformClick()
+        Assert.Equal({"5", "1", "4"}, se.PanelItems.Controls.Cast(Of Control).Select(Function(c) c.Name))
     End Sub
 
     <Fact>
