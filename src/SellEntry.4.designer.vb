@@ -1,4 +1,0 @@
-Partial Class SellEntry
-    Inherits System.Windows.Forms.Form
-
-End Class
