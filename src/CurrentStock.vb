@@ -5,8 +5,6 @@ Public Class CurrentStock
     Dim no, i, j, k, l As Integer
     Dim str, filename, deskpath As String
     Dim info As System.IO.FileInfo
-    Dim itm_name, entrytype, itm_code As String
-    Dim cur_stock As Single
 
     Private Sub CurrentStock_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Call CreateStockData()

@@ -8,7 +8,7 @@ Public Class CustomerMaster
     Dim flag As Boolean
     Dim myid As Integer
     Dim pos As Integer
-    Dim no, i, j, k, l As Integer
+    Dim no, k As Integer
     Dim str As String
     Dim filename As String
     Dim deskpath As String
@@ -344,7 +344,6 @@ Public Class CustomerMaster
                 info = New System.IO.FileInfo(deskpath & "\" & filename & ".xls")
             End While
             filename = deskpath & "\" & filename & ".xls"
-            Dim opt As Object = Reflection.Missing.Value
             Dim wbkSource As Excel.Workbook = xlap.Workbooks.Add(Reflection.Missing.Value)
             Dim wksCurrent As Excel.Worksheet = wbkSource.Sheets("sheet1")
             wksCurrent.Columns.ColumnWidth = 20
@@ -417,7 +416,6 @@ Public Class CustomerMaster
         Dim result As Integer
         Dim str2, d() As String
         Dim str As String = ""
-        Dim sstr As String
 
         ReDim d(1000)
         Port = New IO.Ports.SerialPort()

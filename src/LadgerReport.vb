@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Imports System.Data.SQLite
 Imports System.IO
 Public Class LadgerReport
-    Dim itmcode, i, j, k, l As Integer
+    Dim itmcode, i, j, k As Integer
     Dim itmname As String
     Dim openentry, openbal, closebal, saleqty, purqty, wastqty, adjplus, adjminus As Single
     Dim no As Integer
@@ -157,7 +157,6 @@ NextRec:
                 info = New FileInfo(deskpath & "\" & filename & ".xls")
             Loop
             filename = deskpath & "\" & filename & ".xls"
-            Dim missing As Object = System.Reflection.Missing.Value
             Dim xlbook As Microsoft.Office.Interop.Excel.Workbook = xlapp.Workbooks.Add
             ' This relies on the new workbook's default first sheet name.
             Dim xlsheet As Microsoft.Office.Interop.Excel.Worksheet = xlbook.Sheets("sheet1")

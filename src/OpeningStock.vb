@@ -1,10 +1,10 @@
 Imports System.Data.OleDb
 Imports excel = Microsoft.Office.Interop.Excel
 Public Class OpeningStock
-    Dim myid, prdid, unitid As Integer
+    Dim myid, prdid As Integer
     Dim query, itemname As String
     Dim exist As Boolean
-    Dim no, i, j, k, l As Integer
+    Dim no, i, j, k As Integer
     Dim str, filename, deskpath As String
     Dim info As System.IO.FileInfo
 
@@ -160,7 +160,6 @@ SaveDone:
                 info = New System.IO.FileInfo(deskpath & "\" & filename & ".xls")
             End While
             filename = deskpath & "\" & filename & ".xls"
-            Dim misValue As Object = System.Reflection.Missing.Value
             Dim workbook As excel.Workbook = app.Workbooks.Add(System.Reflection.Missing.Value)
             Dim worksheet As excel.Worksheet = workbook.Sheets("sheet1")
             worksheet.Columns.ColumnWidth = 20

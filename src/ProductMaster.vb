@@ -20,14 +20,8 @@ Public Class ProductMaster
     Dim no, i, j, k, l As Integer
     Dim str As String
     Dim filename, deskpath As String
-    Dim imagedir As String
     Dim info As System.IO.FileInfo
     Dim sflag As Boolean
-    Dim baseid, catid As Integer
-    Dim priceedit As String
-    Dim weight As String
-    Dim oldimagepath As String
-    Dim picstr As String
     Dim o As Object
     ''''''''''''''''''''''''''''''''''''''''''''''''''''
     Private Sub EnableButton(ByVal enable As Boolean)

@@ -139,8 +139,8 @@ Public Class PurchaseDisplay
 
         End Try
     End Sub
-    Dim tot, no, i, j, k, l As Integer
-    Dim str, filename, deskpath, imagedir, subquery, searchstr As String
+    Dim tot, no, i, j, k As Integer
+    Dim str, filename, deskpath, subquery, searchstr As String
     ''' <summary>
     ''' This builds a comma-separated list of the purchase ids currently shown in dgpurchase, for
     ''' use in the export's IN clause.

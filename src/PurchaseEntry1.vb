@@ -2,9 +2,8 @@ Imports System.Data.OleDb
 Imports Excel = Microsoft.Office.Interop.Excel
 
 Public Class PurchaseEntry1
-    Dim itmexist As Boolean ''itemexist variable is used when the items is existed in the stock table then it value will be true other wise false
     Dim i, j, k, counter, purinvno, mypurproductid, myprodid As Integer
-    Dim itmcode, itmname, hsncode, category, brand, context, str As String
+    Dim context, str As String
     Dim gstper As Integer
     Dim baseamt, gstamt, qtytot, pricetot, saletot, purtot, gsttot, tottotal As Single
 

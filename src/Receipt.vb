@@ -6,9 +6,7 @@ Imports System.Web
 
 Public Class Receipt
     Dim query, context As String
-    Dim flag As Boolean
-    Dim myid, pos, no, i, j, k, l As Integer
-    Dim str, filename, deskpath As String
+    Dim myid, no, j As Integer
     Dim info As FileInfo
     Dim custid As Integer
     Dim custbal As Single
@@ -346,7 +344,7 @@ Public Class Receipt
             ' at 250 points with 5-point margins. For example, a PrintPaperSize of 3 gives a page
             ' 216 points wide.
             doc = New iTextSharp.text.Document(New iTextSharp.text.Rectangle(PrintPaperSize * 72, 250), 5, 5, 5, 5)
-            Dim writer = PdfWriter.GetInstance(doc, New FileStream(fname, FileMode.Create))
+            PdfWriter.GetInstance(doc, New FileStream(fname, FileMode.Create))
             doc.Open()
             scom3 = New SQLiteCommand("select * from appsetting", scon)
             sdr3 = scom3.ExecuteReader()

@@ -3,12 +3,9 @@ Imports System.IO
 Imports Microsoft.Office.Interop
 
 Public Class SalesByDate
-    Dim query, myrec, curstr As String
-    Dim tot As Integer
-    Dim flag As Boolean
+    Dim curstr As String
     Dim no As Integer
     Dim i, j, k As Integer
-    Dim l As Integer
     Dim str, filename, deskpath As String
     Dim info As FileInfo
 

@@ -4,17 +4,14 @@ Imports System.IO
 Imports System.Windows.Forms
 
 Public Class SellDisplay
-    Dim dc1 As New AutoCompleteStringCollection
-    Dim dc2 As New AutoCompleteStringCollection
     Dim dc3 As New AutoCompleteStringCollection
-    Dim da1, da2 As OleDbDataAdapter
+    Dim da1 As OleDbDataAdapter
     Dim totqty As Integer
     Dim query As String
     Dim pos, myid As Integer
-    Dim tot, no, i, j, k, l As Integer
+    Dim tot, no, i, j, k As Integer
     Dim str, filename As String
     Dim deskpath As String
-    Dim imagedir As String
     Dim subquery, searchstr As String
     Dim info As FileInfo
     ''' <summary>

@@ -27,7 +27,7 @@ Partial Public Class SellEntry
         ' Set left, right, top and  bottom margins
         Dim pdfdoc = New Document(New Rectangle(PrintPaperSize * 72, tableheight), 5.0F, 5.0F, 5.0F, 5.0F)
         ' Create a PdfWriter for our output file
-        Dim pdfwriter As PdfWriter = PdfWriter.GetInstance(pdfdoc, New FileStream(fname, FileMode.Create))
+        PdfWriter.GetInstance(pdfdoc, New FileStream(fname, FileMode.Create))
         pdfdoc.Open()
         scom3 = New SQLiteCommand("select * from appsetting", scon)
         sdr3 = scom3.ExecuteReader
@@ -290,9 +290,6 @@ Partial Public Class SellEntry
     Private Sub CreatePDF()
         Dim input As String
         Try
-            Dim bf As BaseFont = BaseFont.CreateFont(BaseFont.TIMES_BOLD, BaseFont.CP1252, BaseFont.NOT_EMBEDDED)
-            Dim bf1 As BaseFont = BaseFont.CreateFont(BaseFont.TIMES_ROMAN, BaseFont.CP1252, BaseFont.NOT_EMBEDDED)
-
             Dim k As Integer = 1
             ' The day and month are not zero-padded, so the name varies in length.
             Dim name As String = "Sale Invoice_" & myid & "_" & Now.Day & "-" & Now.Month.ToString & "-" & Now.Year

@@ -39,7 +39,7 @@ Partial Public Class SellEntry
         Dim doc As New iTextSharp.text.Document(New iTextSharp.text.Rectangle((PrintPaperSize * 72), hght), 5, 5, 5, 5)
 
         ' FileMode.Create replaces any existing file at fname.
-        Dim wrt As iTextSharp.text.pdf.PdfWriter = iTextSharp.text.pdf.PdfWriter.GetInstance(doc, New System.IO.FileStream(fname, IO.FileMode.Create))
+        iTextSharp.text.pdf.PdfWriter.GetInstance(doc, New System.IO.FileStream(fname, IO.FileMode.Create))
         doc.Open()
 
         ' The app settings reader stays open until the footer is written, because terms, tagline

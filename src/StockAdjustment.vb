@@ -12,9 +12,8 @@ Public Class StockAdjustment
     Dim str, filename As String
     Dim deskpath As String
     Dim info As FileInfo
-    Dim itm_name, entrytype As String
+    Dim itm_name As String
     Dim itm_code As String
-    Dim cur_stock As Single
 
     ''' <summary>
     ''' Both overlay panels start hidden. Panel3 is shown only after a LEDGER button is clicked.

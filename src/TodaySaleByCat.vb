@@ -5,11 +5,10 @@ Imports System.Text.RegularExpressions
 Imports Excel = Microsoft.Office.Interop.Excel
 Public Class TodaySaleByCat
     Dim query As String
-    Dim myrec As String
     Dim curstr As String
     Dim datestr As String
     Dim totquery As String
-    Dim no, i, j, k, l As Integer
+    Dim no, i, j, k As Integer
     Dim str, filename, deskpath As String
     Dim info As System.IO.FileInfo
 
@@ -43,10 +42,6 @@ Public Class TodaySaleByCat
         End Try
     End Sub
     Private Sub CreateSalesGrid()
-        Dim curvalue1 As String
-        Dim curvalue2 As String
-        Dim curvalue3 As String
-        Dim curvalue4 As String
         Try
             ' Clearing first keeps a repeated call from appending the same categories again.
             dgvsales.Rows.Clear()
@@ -113,7 +108,6 @@ Public Class TodaySaleByCat
                 info = New System.IO.FileInfo(deskpath & "\" & filename & ".xls")
             End While
             filename = deskpath & "\" & filename & ".xls"
-            Dim oMissing As Object = System.Reflection.Missing.Value
 
             ' Get a new workbook.
             Dim oBook As Excel.Workbook
