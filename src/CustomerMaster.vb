@@ -398,7 +398,7 @@ Public Class CustomerMaster
             MsgBox(ex.Message, , "Export Error")
         End Try
     End Sub
-    Private Sub txtarea_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtaddress.Validated
+    Private Sub txtaddress_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtaddress.Validated
         txtaddress.Text = StrConv(txtaddress.Text, vbProperCase)
     End Sub
     Private Sub txtcity_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtcity.Validated

@@ -12,11 +12,9 @@ Public Class DeleteData
     ''' </summary>
     Private Sub cmddelcust_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmddelcust.Click
         Try
-            Dim shw As String
+            Dim shw As DialogResult
             shw = MessageBox.Show("Are You Sure Want To Delete All Customers?", "Delete Customers", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-            ' shw holds the DialogResult as a string. The check works because DialogResult.Yes and
-            ' vbYes share the value 6, so keep both sides in step if either changes.
-            If shw = vbYes Then
+            If shw = DialogResult.Yes Then
                 ' The statements run one at a time with no transaction. If a later one fails, the
                 ' tables already emptied stay empty.
                 com1 = New OleDbCommand("delete from customer", con)
@@ -39,9 +37,9 @@ Public Class DeleteData
 
     Private Sub cmddelvend_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmddelvend.Click
         Try
-            Dim shw As String
+            Dim shw As DialogResult
             shw = MessageBox.Show("Are You Sure Want To Delete All Vendors?", "Delete Vendors", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-            If shw = vbYes Then
+            If shw = DialogResult.Yes Then
                 com1 = New OleDbCommand("delete from vendor", con)
                 com1.ExecuteNonQuery()
                 MsgBox("All Records Deleted", MsgBoxStyle.OkOnly, "Delete Complete")
@@ -53,9 +51,9 @@ Public Class DeleteData
 
     Private Sub cmddelitem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmddelitem.Click
         Try
-            Dim shw As String
+            Dim shw As DialogResult
             shw = MessageBox.Show("Are You Sure Want To Delete All Items?", "Delete Items", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-            If shw = vbYes Then
+            If shw = DialogResult.Yes Then
                 ' Only Product is emptied; sale, purchase and stock rows that name items stay.
                 com1 = New OleDbCommand("delete from Product", con)
                 com1.ExecuteNonQuery()
@@ -68,9 +66,9 @@ Public Class DeleteData
 
     Private Sub cmddelpur_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmddelpur.Click
         Try
-            Dim shw As String
+            Dim shw As DialogResult
             shw = MessageBox.Show("Are You Sure Want To Delete All Purchase Orders?", "Delete Purchase Orders", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-            If shw = vbYes Then
+            If shw = DialogResult.Yes Then
                 com1 = New OleDbCommand("delete from purchase", con)
                 com1.ExecuteNonQuery()
                 com1 = New OleDbCommand("delete from purchaseproduct", con)
@@ -87,9 +85,9 @@ Public Class DeleteData
 
     Private Sub cmddelsale_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmddelsale.Click
         Try
-            Dim shw As String
+            Dim shw As DialogResult
             shw = MessageBox.Show("Are You Sure Want To Delete All Sale Entries?", "Delete Sale Entries", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-            If shw = vbYes Then
+            If shw = DialogResult.Yes Then
                 com1 = New OleDbCommand("delete from sale", con)
                 com1.ExecuteNonQuery()
                 com1 = New OleDbCommand("delete from saleproduct", con)
@@ -106,9 +104,9 @@ Public Class DeleteData
 
     Private Sub cmddelopen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmddelopen.Click
         Try
-            Dim shw As String
+            Dim shw As DialogResult
             shw = MessageBox.Show("Are You Sure Want To Delete All Open Stock?", "Delete Open Stock", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-            If shw = vbYes Then
+            If shw = DialogResult.Yes Then
                 com1 = New OleDbCommand("delete from openstock", con)
                 com1.ExecuteNonQuery()
                 ' Opening stock ledger rows go together with openstock so stock and ledger stay
@@ -125,9 +123,9 @@ Public Class DeleteData
 
     Private Sub cmddelcategory_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmddelcategory.Click
         Try
-            Dim shw As String
+            Dim shw As DialogResult
             shw = MessageBox.Show("Are You Sure Want To Category?", "Delete Category", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-            If shw = vbYes Then
+            If shw = DialogResult.Yes Then
                 com1 = New OleDbCommand("delete from category", con)
                 com1.ExecuteNonQuery()
                 MsgBox("All Records Deleted", MsgBoxStyle.OkOnly, "Delete Complete")
@@ -143,9 +141,9 @@ Public Class DeleteData
     ''' </summary>
     Private Sub cmddeliteminv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmddeliteminv.Click
         Try
-            Dim shw As String
+            Dim shw As DialogResult
             shw = MessageBox.Show("Are You Sure Want To Delete All Open Stock?", "Delete Open Stock", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-            If shw = vbYes Then
+            If shw = DialogResult.Yes Then
                 com1 = New OleDbCommand("delete from openstock", con)
                 com1.ExecuteNonQuery()
                 com1 = New OleDbCommand("delete from ladger where ladgertype='Opening'", con)

@@ -9,22 +9,22 @@ Public Class MDIMain
     ''' there before Me.Close(), which keeps the FormClosing that Close raises from calling
     ''' CloseApplication again.
     ''' </summary>
-    Private flag As Boolean
+    Private running As Boolean
 
     Private Sub MDIMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' A closing that did not start in CloseApplication, such as the window's close box, still
-        ' shuts the whole application down. Once CloseApplication has cleared flag, the nested
+        ' shuts the whole application down. Once CloseApplication has cleared running, the nested
         ' close skips this call.
-        If flag = True Then CloseApplication()
+        If running = True Then CloseApplication()
     End Sub
 
     Private Sub MDIMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' An exception while the settings are read is shown, and the reader closed; the defaults
         ' and the menu visibility below are applied all the same.
         Try
-            ' flag is set first so that a close after any failure later in Load still reaches
+            ' running is set first so that a close after any failure later in Load still reaches
             ' CloseApplication.
-            flag = True
+            running = True
             ' This gives the left style a value when the settings table has no row. In that case
             ' the other settings keep whatever value they already held.
             MyLStyleId = 1
@@ -242,17 +242,17 @@ Public Class MDIMain
     End Sub
 
     Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
-        ' flag may already be False after an earlier shutdown, and CloseApplication does nothing
+        ' running may already be False after an earlier shutdown, and CloseApplication does nothing
         ' then. Setting it here makes the Exit menu always start the shutdown.
-        flag = True
+        running = True
         CloseApplication()
     End Sub
 
     Private Sub CloseApplication()
-        ' flag must be set to False before Me.Close(). Close raises FormClosing, which calls back
-        ' here only while flag is True, so this order stops the shutdown from running twice.
-        If flag = True Then
-            flag = False
+        ' running must be set to False before Me.Close(). Close raises FormClosing, which calls back
+        ' here only while running is True, so this order stops the shutdown from running twice.
+        If running = True Then
+            running = False
             ' RFlag is set before Me.Close(), so it already holds True while the closing events of
             ' this and other forms run.
             RFlag = True
@@ -323,7 +323,7 @@ Public Class MDIMain
         End If
     End Sub
 
-    Private Sub mnupurchasedisplay_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnupurchasedisplay.Click
+    Private Sub mnupurchasedisplay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnupurchasedisplay.Click
         If Not IsNothing(MPurDisplay) Then
             If MPurDisplay.IsDisposed = False Then
                 MPurDisplay.Show()
@@ -682,7 +682,7 @@ Public Class MDIMain
     End Sub
 
     Private Sub mnuregister_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuregister.Click
-        ' The main window is only hidden, not closed, so flag stays True and every open child form
+        ' The main window is only hidden, not closed, so running stays True and every open child form
         ' is kept.
         Dia1 = New Dialog1
         Dia1.Show()

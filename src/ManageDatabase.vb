@@ -22,7 +22,7 @@ Public Class ManageDatabase
 
     End Sub
 
-    Private Sub cmdupload_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdupload.Click
+    Private Sub cmdupload_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdupload.Click
         OpenFileDialog1.InitialDirectory = AppPath & "\BackupFolder"
         OpenFileDialog1.Filter = "All Files|*.*|database Files|*.mdb"
         ' Cleared so that a cancelled dialog leaves an empty path, which the restore check then

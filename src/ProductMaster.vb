@@ -13,16 +13,15 @@ Public Class ProductMaster
     ''' </summary>
     Dim queryparams As New List(Of String)
     Dim context As String
-    Dim flag1 As Boolean
-    Dim flag2 As Boolean
+    Dim hasCondition As Boolean
+    Dim codeExists As Boolean
     Dim myid As Integer
     Dim pos As Integer
     Dim no, i, j, k, l As Integer
     Dim str As String
     Dim filename, deskpath As String
     Dim info As System.IO.FileInfo
-    Dim sflag As Boolean
-    Dim o As Object
+    Dim searchMode As Boolean
     ''''''''''''''''''''''''''''''''''''''''''''''''''''
     Private Sub EnableButton(ByVal enable As Boolean)
         ' True is browse mode, with Add, Delete, Search and Export live. Save and Cancel always
@@ -158,8 +157,8 @@ Public Class ProductMaster
         End Try
     End Sub
     ''' <summary>
-    ''' Sets flag2 to True and shows a message when a product already has this prdid. It never sets
-    ''' flag2 back to False, and a query error shows its own message and leaves flag2 unchanged.
+    ''' Sets codeExists to True and shows a message when a product already has this prdid. It never sets
+    ''' codeExists back to False, and a query error shows its own message and leaves codeExists unchanged.
     ''' </summary>
     Private Sub checkbarcode(ByVal myicode As String)
         Try
@@ -167,7 +166,7 @@ Public Class ProductMaster
             com1.Parameters.AddWithValue("@prdid", myicode)
             dr1 = com1.ExecuteReader
             If dr1.Read Then
-                flag2 = True
+                codeExists = True
                 MsgBox("Itemcode/Barcode already exist", , "Exist")
                 txtitemcode.Focus()
                 txtitemcode.SelectAll()
@@ -180,24 +179,24 @@ Public Class ProductMaster
 
     Private Sub cmdsave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdsave.Click
         Try
-            ' StrConv 1 upper-cases the item code and 3 proper-cases the names, e.g. "black
+            ' StrConv upper-cases the item code and proper-cases the names, e.g. "black
             ' leather" becomes "Black Leather". The Validated handlers do the same; repeating it
             ' here gives stored values that casing whether or not those handlers ran.
-            txtitemcode.Text = StrConv(txtitemcode.Text, 1)
-            txtprodname.Text = StrConv(txtprodname.Text, 3)
-            txtitemname.Text = StrConv(txtitemname.Text, 3)
-            cmbbrand.Text = StrConv(cmbbrand.Text, 3)
-            cmbcategory.Text = StrConv(cmbcategory.Text, 3)
-            cmbsubcategory.Text = StrConv(cmbsubcategory.Text, 3)
-            txtcolour.Text = StrConv(txtcolour.Text, 3)
+            txtitemcode.Text = StrConv(txtitemcode.Text, VbStrConv.Uppercase)
+            txtprodname.Text = StrConv(txtprodname.Text, VbStrConv.ProperCase)
+            txtitemname.Text = StrConv(txtitemname.Text, VbStrConv.ProperCase)
+            cmbbrand.Text = StrConv(cmbbrand.Text, VbStrConv.ProperCase)
+            cmbcategory.Text = StrConv(cmbcategory.Text, VbStrConv.ProperCase)
+            cmbsubcategory.Text = StrConv(cmbsubcategory.Text, VbStrConv.ProperCase)
+            txtcolour.Text = StrConv(txtcolour.Text, VbStrConv.ProperCase)
             ' With an empty item code neither the insert nor the update runs, and the form stays
             ' as typed.
             If txtitemcode.Text <> "" Then
                 If context = "Add" Then
-                    ' checkbarcode only ever sets flag2 to True, so it is reset before each call.
-                    flag2 = False
+                    ' checkbarcode only ever sets codeExists to True, so it is reset before each call.
+                    codeExists = False
                     checkbarcode(txtitemcode.Text)
-                    If flag2 = True Then
+                    If codeExists = True Then
                         Exit Sub
                     End If
                     myid = FindNextNo("product")
@@ -222,8 +221,8 @@ Public Class ProductMaster
                     com1.Parameters.AddWithValue("@totalbsp", txtbillamount.Text)
                     com1.ExecuteNonQuery()
                 Else
-                    flag2 = False
-                    If flag2 = False Then
+                    codeExists = False
+                    If codeExists = False Then
                         com1 = New OleDbCommand("update product set prdid=?,productname=?,hsncode=?,itemname=?,brand=?,category=?,subcategory=?,[size]=?,colour=?,details=?,baseamount=?,gst=?,gstamount=?,totalbsp=? where id=?", con)
                         com1.Parameters.AddWithValue("@prdid", txtitemcode.Text)
                         com1.Parameters.AddWithValue("@productname", txtprodname.Text)
@@ -283,7 +282,7 @@ Public Class ProductMaster
             com1 = New OleDbCommand("select * from product where id=?", con)
             com1.Parameters.AddWithValue("@id", Val(txtsrno.Text))
             dr1 = com1.ExecuteReader
-            ' Setting the text boxes fires their TextChanged handlers, so while sflag is set the
+            ' Setting the text boxes fires their TextChanged handlers, so while searchMode is set the
             ' grid is re-filtered to the clicked record's values.
             Do While dr1.Read
                 txtsrno.Text = dr1.Item("id")
@@ -307,36 +306,36 @@ Public Class ProductMaster
         End Try
     End Sub
 
-    Private Sub txtarticleno_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtprodname.Validated
-        txtprodname.Text = StrConv(txtprodname.Text, 3)
+    Private Sub txtprodname_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtprodname.Validated
+        txtprodname.Text = StrConv(txtprodname.Text, VbStrConv.ProperCase)
     End Sub
 
     Private Sub txtitemname_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtitemname.Validated
-        txtitemname.Text = StrConv(txtitemname.Text, 3)
+        txtitemname.Text = StrConv(txtitemname.Text, VbStrConv.ProperCase)
     End Sub
 
     Private Sub cmdcancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdcancel.Click
         ClearText()
         EnableButton(True)
         EnableText(False)
-        ' ClearText ran with sflag still set, so each cleared field that held text re-ran the
+        ' ClearText ran with searchMode still set, so each cleared field that held text re-ran the
         ' search. The reset below leaves the unfiltered list and no parameters either way.
-        sflag = False
+        searchMode = False
         query = "select * from product order by id"
         queryparams.Clear()
         ShowGrid()
     End Sub
 
-    Private Sub cmdedit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdsearch.Click
+    Private Sub cmdsearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdsearch.Click
         EnableText(True)
         EnableButton(False)
         ' EnableButton(False) switched Save on. Search mode leaves only Cancel to get out of it.
         cmdsave.Enabled = False
         txtitemcode.Enabled = True
         txtitemcode.Focus()
-        ' From here every edit to a search field re-runs CreateQuery. sflag stays set until
+        ' From here every edit to a search field re-runs CreateQuery. searchMode stays set until
         ' Cancel.
-        sflag = True
+        searchMode = True
     End Sub
 
     Private Sub cmdexcel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdexcel.Click
@@ -356,7 +355,6 @@ Public Class ProductMaster
                 info = New System.IO.FileInfo(deskpath & "\" & filename & ".xls")
             Loop
             filename = deskpath & "\" & filename & ".xls"
-            Dim o As Object = System.Reflection.Missing.Value
             Dim excelbook As Excel.Workbook = excelapp.Workbooks.Add(System.Reflection.Missing.Value)
             Dim excelsheet As Excel.Worksheet = CType(excelbook.Sheets("sheet1"), Excel.Worksheet)
             excelsheet.Columns.ColumnWidth = 8
@@ -474,13 +472,13 @@ Public Class ProductMaster
                     j = j + 1
                 Next
                 k = k + 1
-                data(1) = StrConv(data(1), 1)
-                data(2) = StrConv(data(2), 3)
-                data(4) = StrConv(data(4), 3)
-                data(5) = StrConv(data(5), 3)
-                data(6) = StrConv(data(6), 3)
-                data(7) = StrConv(data(7), 3)
-                data(9) = StrConv(data(9), 3)
+                data(1) = StrConv(data(1), VbStrConv.Uppercase)
+                data(2) = StrConv(data(2), VbStrConv.ProperCase)
+                data(4) = StrConv(data(4), VbStrConv.ProperCase)
+                data(5) = StrConv(data(5), VbStrConv.ProperCase)
+                data(6) = StrConv(data(6), VbStrConv.ProperCase)
+                data(7) = StrConv(data(7), VbStrConv.ProperCase)
+                data(9) = StrConv(data(9), VbStrConv.ProperCase)
                 ' Val reads up to the first character it cannot parse, so "1,200" becomes 1. The
                 ' result is then rounded half to even, so 12.5 becomes 12.
                 data(11) = Math.Round(Val(data(11)))
@@ -488,11 +486,11 @@ Public Class ProductMaster
                 data(13) = Math.Round(Val(data(13)))
                 data(14) = Math.Round(Val(data(14)))
                 data(15) = Math.Round(Val(data(15)))
-                flag2 = False
+                codeExists = False
                 checkbarcode(data(1))
                 ' A row whose item code already exists is skipped after checkbarcode's message,
                 ' not updated.
-                If flag2 = False Then
+                If codeExists = False Then
                     com1 = New OleDbCommand("insert into product values (?,?,?,?,?,?,?,?,?,?,?,?,?,?,?) ", con)
                     com1.Parameters.AddWithValue("@p0", data(0))
                     com1.Parameters.AddWithValue("@p1", data(1))
@@ -534,81 +532,81 @@ Public Class ProductMaster
     End Sub
 
     Private Sub txtitemcode_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtitemcode.Validated
-        txtitemcode.Text = StrConv(txtitemcode.Text, 1)
+        txtitemcode.Text = StrConv(txtitemcode.Text, VbStrConv.Uppercase)
     End Sub
 
     Private Sub cmbbrand_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbbrand.Validated
-        cmbbrand.Text = StrConv(cmbbrand.Text, 3)
+        cmbbrand.Text = StrConv(cmbbrand.Text, VbStrConv.ProperCase)
     End Sub
 
     Private Sub cmbcategory_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbcategory.Validated
-        cmbcategory.Text = StrConv(cmbcategory.Text, 3)
+        cmbcategory.Text = StrConv(cmbcategory.Text, VbStrConv.ProperCase)
     End Sub
 
     Private Sub cmbsubcategory_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbsubcategory.Validated
-        cmbsubcategory.Text = StrConv(cmbsubcategory.Text, 3)
+        cmbsubcategory.Text = StrConv(cmbsubcategory.Text, VbStrConv.ProperCase)
     End Sub
 
     Private Sub txtcolour_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtcolour.Validated
-        txtcolour.Text = StrConv(txtcolour.Text, 3)
+        txtcolour.Text = StrConv(txtcolour.Text, VbStrConv.ProperCase)
     End Sub
 
     Private Sub txtitemcode_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtitemcode.TextChanged
-        If sflag = True Then
+        If searchMode = True Then
             CreateQuery()
         End If
     End Sub
 
     Private Sub cmbcategory_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbcategory.SelectedIndexChanged
-        If sflag = True Then
+        If searchMode = True Then
             CreateQuery()
         End If
     End Sub
 
     Private Sub txtprodname_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtprodname.TextChanged
-        If sflag = True Then
+        If searchMode = True Then
             CreateQuery()
         End If
     End Sub
 
     Private Sub txthsncode_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txthsncode.TextChanged
-        If sflag = True Then
+        If searchMode = True Then
             CreateQuery()
         End If
     End Sub
 
     Private Sub txtitemname_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtitemname.TextChanged
-        If sflag = True Then
+        If searchMode = True Then
             CreateQuery()
         End If
     End Sub
 
     Private Sub cmbbrand_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbbrand.SelectedIndexChanged
-        If sflag = True Then
+        If searchMode = True Then
             CreateQuery()
         End If
     End Sub
 
     Private Sub cmbsubcategory_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbsubcategory.SelectedIndexChanged
-        If sflag = True Then
+        If searchMode = True Then
             CreateQuery()
         End If
     End Sub
 
     Private Sub cmbsize_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbsize.SelectedIndexChanged
-        If sflag = True Then
+        If searchMode = True Then
             CreateQuery()
         End If
     End Sub
 
     Private Sub txtcolour_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtcolour.TextChanged
-        If sflag = True Then
+        If searchMode = True Then
             CreateQuery()
         End If
     End Sub
 
     Private Sub txtdetails_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtdetails.TextChanged
-        If sflag = True Then
+        If searchMode = True Then
             CreateQuery()
         End If
     End Sub
@@ -618,91 +616,91 @@ Public Class ProductMaster
             ' Every filled field must match exactly. An empty field adds no condition.
             query = "select * from product where "
             queryparams.Clear()
-            flag1 = False
+            hasCondition = False
             If txtitemcode.Text <> "" Then
-                If flag1 = True Then
+                If hasCondition = True Then
                     query = query & " and "
                 End If
-                flag1 = True
+                hasCondition = True
                 query = query & " prdid =?"
                 queryparams.Add(txtitemcode.Text)
             End If
             If txtprodname.Text <> "" Then
-                If flag1 = True Then
+                If hasCondition = True Then
                     query = query & " and "
                 End If
-                flag1 = True
+                hasCondition = True
                 query = query & " productname =?"
                 queryparams.Add(txtprodname.Text)
             End If
             If txthsncode.Text <> "" Then
-                If flag1 = True Then
+                If hasCondition = True Then
                     query = query & " and "
                 End If
-                flag1 = True
+                hasCondition = True
                 query = query & " hsncode =?"
                 queryparams.Add(txthsncode.Text)
             End If
             If txtitemname.Text <> "" Then
-                If flag1 = True Then
+                If hasCondition = True Then
                     query = query & " and "
                 End If
-                flag1 = True
+                hasCondition = True
                 query = query & " itemname =?"
                 queryparams.Add(txtitemname.Text)
             End If
             If cmbbrand.Text <> "" Then
-                If flag1 = True Then
+                If hasCondition = True Then
                     query = query & " and "
                 End If
-                flag1 = True
+                hasCondition = True
                 query = query & " brand =?"
                 queryparams.Add(cmbbrand.Text)
             End If
             If cmbcategory.Text <> "" Then
-                If flag1 = True Then
+                If hasCondition = True Then
                     query = query & " and "
                 End If
-                flag1 = True
+                hasCondition = True
                 query = query & " category =?"
                 queryparams.Add(cmbcategory.Text)
             End If
             If cmbsubcategory.Text <> "" Then
-                If flag1 = True Then
+                If hasCondition = True Then
                     query = query & " and "
                 End If
-                flag1 = True
+                hasCondition = True
                 query = query & " subcategory =?"
                 queryparams.Add(cmbsubcategory.Text)
             End If
             If cmbsize.Text <> "" Then
-                If flag1 = True Then
+                If hasCondition = True Then
                     query = query & " and "
                 End If
-                flag1 = True
+                hasCondition = True
                 query = query & " [size] =?"
                 queryparams.Add(cmbsize.Text)
             End If
             If txtcolour.Text <> "" Then
-                If flag1 = True Then
+                If hasCondition = True Then
                     query = query & " and "
                 End If
-                flag1 = True
+                hasCondition = True
                 query = query & " colour = ? "
                 queryparams.Add(txtcolour.Text)
             End If
             If txtdetails.Text <> "" Then
-                If flag1 = True Then
+                If hasCondition = True Then
                     query = query & " and "
                 End If
-                flag1 = True
+                hasCondition = True
                 query = query & " details = ? "
                 queryparams.Add(txtdetails.Text)
             End If
             ' With no field filled the where clause would be empty, so the unfiltered query
             ' replaces it. Example: item code "A1" and colour "Black" give "... where  prdid =?
             ' and  colour = ?  order by id" with queryparams {"A1", "Black"}.
-            If flag1 = True Then
+            If hasCondition = True Then
                 query = query & " order by id"
             Else
                 query = "select * from product order by id"

@@ -250,13 +250,13 @@ Public Class SellDisplay
     End Sub
 
     Private Sub cmddelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmddelete.Click
-        Dim x As String
+        Dim x As DialogResult
 
         ' myid is the invoice id from the last grid click. Nothing is deleted unless the answer is
         ' Yes.
         x = MessageBox.Show("Are You Sure Want To Delete " & myid & " ?", "Delete Record", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 
-        If x = vbYes Then
+        If x = DialogResult.Yes Then
             Try
                 Dim arqty As Single
                 Dim arcode, arname As String

@@ -288,7 +288,7 @@ Partial Public Class SellEntry
         PDF_Papersize2(fname)
     End Sub
     Private Sub CreatePDF()
-        Dim input As String
+        Dim input As DialogResult
         Try
             Dim k As Integer = 1
             ' The day and month are not zero-padded, so the name varies in length.
@@ -323,7 +323,7 @@ Partial Public Class SellEntry
             MessageBox.Show("Print request send successfully")
 
             input = MessageBox.Show("Do you want to show print out?", "Printout", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-            If input = vbYes Then Process.Start(name)
+            If input = DialogResult.Yes Then Process.Start(name)
 
         Catch ex2 As Exception
             MsgBox(ex2.Message, vbOKOnly, "Error in CreatePDF")
@@ -414,7 +414,7 @@ Partial Public Class SellEntry
         txtcustname.Text = StrConv(txtcustname.Text, VbStrConv.ProperCase)
     End Sub
 
-    Private Sub cmdaddarea_Click(sender As Object, e As EventArgs) Handles cmdaddres.Click
+    Private Sub cmdaddres_Click(sender As Object, e As EventArgs) Handles cmdaddres.Click
         GCustMob = txtcustmobile.Text
         ' A form that has been closed is disposed, so a new CustomerMaster is created and parented
         ' to ObjMain. An open one is only brought to the front.

@@ -416,7 +416,7 @@ Partial Public Class SellEntry
     Private Sub cmdclose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdclose.Click
         Me.Close()
     End Sub
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ReadScaleWeight(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
         Dim sport As New System.IO.Ports.SerialPort
         Dim counter As Integer

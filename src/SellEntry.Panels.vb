@@ -294,7 +294,7 @@ Partial Public Class SellEntry
         End If
     End Sub
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
         Dim pdfReader As iTextSharp.text.pdf.PdfReader
         Dim p As String = "D:\FruitandVegetablePOS\FruitVegPOS2\FruitandVegetablePOSproject\Invoice\Sale Invoice_1_19-2-2021.pdf"
