@@ -356,7 +356,7 @@ Public Class ProductMaster
             Loop
             filename = deskpath & "\" & filename & ".xls"
             Dim excelbook As Excel.Workbook = excelapp.Workbooks.Add(System.Reflection.Missing.Value)
-            Dim excelsheet As Excel.Worksheet = CType(excelbook.Sheets("sheet1"), Excel.Worksheet)
+            Dim excelsheet As Excel.Worksheet = excelbook.Sheets("sheet1")
             excelsheet.Columns.ColumnWidth = 8
             excelsheet.Range("A1").Value = "SrNo"
             excelsheet.Range("B1").Value = "Barcode"
@@ -454,7 +454,7 @@ Public Class ProductMaster
             excelapp = New Excel.Application
             Dim data(16) As String
             excelbook = excelapp.Workbooks.Open(filename)
-            excelsheet = CType(excelbook.Worksheets.Item("Sheet1"), Excel.Worksheet)
+            excelsheet = excelbook.Worksheets.Item("Sheet1")
             k = 2
             ' Rows are read from row 2 down to the first row whose column A is blank. Rows after a
             ' gap are not imported.
@@ -527,7 +527,7 @@ Public Class ProductMaster
         excelapp.Visible = True
         filename = AppPath & "\Sample\1.xlsx"
         Dim excelbook As Excel.Workbook = excelapp.Workbooks.Open(filename)
-        Dim excelsheet As Excel.Worksheet = CType(excelbook.Worksheets.Item("Sheet1"), Excel.Worksheet)
+        Dim excelsheet As Excel.Worksheet = excelbook.Worksheets.Item("Sheet1")
         excelsheet.Activate()
     End Sub
 

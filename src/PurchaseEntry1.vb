@@ -56,7 +56,7 @@ Public Class PurchaseEntry1
     End Sub
 
     Private Sub cmdupload_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdupload.Click
-        OpenFileDialog1.InitialDirectory = (Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory))
+        OpenFileDialog1.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory)
         OpenFileDialog1.Filter = "Excel (*.xlsx;*.xls;)|*.xlsx;*.xls"
         OpenFileDialog1.FileName = ""
         OpenFileDialog1.ShowDialog()
@@ -107,13 +107,13 @@ Public Class PurchaseEntry1
 
             ' Row 1 is the header. Reading stops at the first row whose column A is empty, so rows
             ' after a blank one are never imported.
-            While xlsheet.Range("A" & CStr(k)).Value() IsNot Nothing
+            While xlsheet.Range("A" & k).Value() IsNot Nothing
                 j = 65
                 ' This reads columns A to P, so arrcell(i - 1) holds column i and empty cells
                 ' become "". A cell holding 0 keeps its 0.
                 For i = 1 To 16
-                    If xlsheet.Range(Chr(j) & CStr(k)).Value() IsNot Nothing Then
-                        arrcell(i - 1) = CStr(xlsheet.Range(Chr(j) & CStr(k)).Value())
+                    If xlsheet.Range(Chr(j) & k).Value() IsNot Nothing Then
+                        arrcell(i - 1) = CStr(xlsheet.Range(Chr(j) & k).Value())
                     Else
                         arrcell(i - 1) = ""
                     End If
@@ -198,7 +198,7 @@ Public Class PurchaseEntry1
             trans.Commit()
 
             Call ClearData()
-            MsgBox(CStr(counter) & " Items Saved", , "Save")
+            MsgBox(counter & " Items Saved", , "Save")
             Call EnableText(False)
             Call EnableButton(True)
         Catch ex As Exception

@@ -99,7 +99,7 @@ Public Class SalesByDate
                 s = CDate(s).AddDays(1)
             End While
             ' Rows start at index zero after the clear, so j + 1 is the number of days listed.
-            lblcount.Text = CStr(j + 1) & " Records"
+            lblcount.Text = j + 1 & " Records"
         Catch ex As Exception
             If dr2 IsNot Nothing Then dr2.Close()
             If dr1 IsNot Nothing Then dr1.Close()

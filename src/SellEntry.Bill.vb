@@ -19,7 +19,7 @@ Partial Public Class SellEntry
         scom5 = New SQLiteCommand("select category_name from category where id=" & catid, scon)
         sdr5 = scom5.ExecuteReader()
         If sdr5.Read Then
-            result = (sdr5("category_name"))
+            result = sdr5("category_name")
         End If
         sdr5.Close()
         Return result
@@ -39,7 +39,7 @@ Partial Public Class SellEntry
             If TypeOf sender Is PictureBox Then
                 pic = sender
             End If
-            id = (pic.Name)
+            id = pic.Name
 
             qty = 0
 
@@ -294,7 +294,7 @@ Partial Public Class SellEntry
         scom5.Parameters.AddWithValue("@unit", If(Unitstr, ""))
         sdr5 = scom5.ExecuteReader()
         If sdr5.Read Then
-            result = (sdr5("id"))
+            result = sdr5("id")
         End If
         sdr5.Close()
         Return result

@@ -484,8 +484,7 @@ Partial Public Class SellEntry
         If TypeOf sender Is Button Then
             btn = CType(sender, Button)
         End If
-        Dim c As String = btn.Name
-        MSCatName = c
+        MSCatName = btn.Name
         FillItems()
     End Sub
 

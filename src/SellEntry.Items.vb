@@ -59,7 +59,7 @@ Partial Public Class SellEntry
 
                 ' Here the tile name is the product id. The category list handler names tiles by
                 ' their caption text instead.
-                pic.Name = (sdr1("id"))
+                pic.Name = sdr1("id")
                 If MyRStyleId = 1 Or MyRStyleId = 2 Then
                     ' The caption is drawn on the source image at y = 165 before it is put in the
                     ' tile. Under StretchImage its place scales with the image, and style 3 tiles
@@ -138,7 +138,7 @@ Partial Public Class SellEntry
                 g = Graphics.FromImage(img)
                 txt = sdr1("prdshortname") & vbCrLf & FormatNumber(sdr1("prdretailprice"), 2) & " @ " & sdr1("base") & " " & FindUnit(sdr1("baseunittype")) 'str
 
-                pic.Name = (txt)
+                pic.Name = txt
                 Using f As New Font("Tahoma", 14), b As New SolidBrush(Color.Blue)
                     g.DrawString(txt, f, b, 5, 165) 'Graphic
                 End Using

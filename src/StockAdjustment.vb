@@ -124,7 +124,6 @@ Public Class StockAdjustment
             End While
             filename = deskpath & "\" & filename & ".xls"
             Dim xlAppls As New Excel.Application
-            Dim unused As Object = System.Reflection.Missing.Value
             Dim xlWorkBookls As Excel.Workbook = xlAppls.Workbooks.Add(System.Reflection.Missing.Value)
             Dim xlWorkSheetls As Excel.Worksheet = xlWorkBookls.Sheets("sheet1")
 
@@ -194,7 +193,6 @@ Public Class StockAdjustment
             End While
             filename = deskpath & "\" & filename & ".xls"
             Dim xlAppls As New Excel.Application
-            Dim unused As Object = System.Reflection.Missing.Value
             Dim xlWorkBookls As Excel.Workbook = xlAppls.Workbooks.Add(System.Reflection.Missing.Value)
             Dim xlWorkSheetls As Excel.Worksheet = xlWorkBookls.Sheets("sheet1")
 

@@ -49,7 +49,7 @@ Public Class TodaySaleByCat
             sdr1 = scom1.ExecuteReader
             While sdr1.Read
                 j = dgvsales.Rows.Add
-                dgvsales.Rows(j).Cells(0).Value = (sdr1("categoryname"))
+                dgvsales.Rows(j).Cells(0).Value = sdr1("categoryname")
                 dgvsales.Rows(j).Cells(1).Value = curstr & " " & FormatNumber(sdr1(1), 2)
                 dgvsales.Rows(j).Cells(2).Value = curstr & " " & FormatNumber(sdr1(2), 2)
                 dgvsales.Rows(j).Cells(3).Value = curstr & " " & FormatNumber(sdr1(3), 2)
