@@ -123,18 +123,18 @@ Public Class StockAdjustment
                 info = New System.IO.FileInfo(deskpath & "\" & filename & ".xls")
             End While
             filename = deskpath & "\" & filename & ".xls"
-            Dim xlAppls As New Excel.Application
-            Dim xlWorkBookls As Excel.Workbook = xlAppls.Workbooks.Add(System.Reflection.Missing.Value)
-            Dim xlWorkSheetls As Excel.Worksheet = xlWorkBookls.Sheets("sheet1")
+            Dim xlApp As New Excel.Application
+            Dim xlWorkBook As Excel.Workbook = xlApp.Workbooks.Add(System.Reflection.Missing.Value)
+            Dim xlWorkSheet As Excel.Worksheet = xlWorkBook.Sheets("sheet1")
 
-            xlWorkSheetls.Columns.ColumnWidth = 20
-            xlWorkSheetls.Range("A1").Value = "Date"
-            xlWorkSheetls.Range("B1").Value = "Type"
-            xlWorkSheetls.Range("C1").Value = "Sale/Pur No"
-            xlWorkSheetls.Range("D1").Value = "Opening Bal"
-            xlWorkSheetls.Range("E1").Value = "Qty Plus"
-            xlWorkSheetls.Range("F1").Value = "Qty Minus"
-            xlWorkSheetls.Range("G1").Value = "Closing Bal"
+            xlWorkSheet.Columns.ColumnWidth = 20
+            xlWorkSheet.Range("A1").Value = "Date"
+            xlWorkSheet.Range("B1").Value = "Type"
+            xlWorkSheet.Range("C1").Value = "Sale/Pur No"
+            xlWorkSheet.Range("D1").Value = "Opening Bal"
+            xlWorkSheet.Range("E1").Value = "Qty Plus"
+            xlWorkSheet.Range("F1").Value = "Qty Minus"
+            xlWorkSheet.Range("G1").Value = "Closing Bal"
 
             ' Row 1 holds the headers, so data starts at row 2.
             k = 2
@@ -143,32 +143,32 @@ Public Class StockAdjustment
             dr1 = com1.ExecuteReader
             While (dr1.Read = True)
 
-                xlWorkSheetls.Range("A" & k).Value = dr1.Item("ladgerdate")
-                xlWorkSheetls.Range("B" & k).Value = dr1.Item("ladgertype")
-                xlWorkSheetls.Range("C" & k).Value = dr1.Item("SalePurAuto")
-                xlWorkSheetls.Range("D" & k).Value = dr1.Item("openingbal")
-                xlWorkSheetls.Range("E" & k).Value = dr1.Item("qtyplus")
-                xlWorkSheetls.Range("F" & k).Value = dr1.Item("Qtyminus")
-                xlWorkSheetls.Range("G" & k).Value = dr1.Item("closingbal")
+                xlWorkSheet.Range("A" & k).Value = dr1.Item("ladgerdate")
+                xlWorkSheet.Range("B" & k).Value = dr1.Item("ladgertype")
+                xlWorkSheet.Range("C" & k).Value = dr1.Item("SalePurAuto")
+                xlWorkSheet.Range("D" & k).Value = dr1.Item("openingbal")
+                xlWorkSheet.Range("E" & k).Value = dr1.Item("qtyplus")
+                xlWorkSheet.Range("F" & k).Value = dr1.Item("Qtyminus")
+                xlWorkSheet.Range("G" & k).Value = dr1.Item("closingbal")
                 k = k + 1
 
             End While
             dr1.Close()
-            Dim Title = xlWorkSheetls.Range("A1", "G1")
+            Dim Title = xlWorkSheet.Range("A1", "G1")
             Title.Font.Bold = True
             Title.Font.Size = 12
 
             ' The workbook is saved and its hidden Excel instance quit before reopening it in a
             ' new visible instance. The user then sees the saved file, not an unsaved copy.
-            xlWorkSheetls.SaveAs(filename)
-            xlWorkBookls.Close()
-            xlAppls.Quit()
-            xlAppls = New Excel.Application
-            xlAppls.Visible = True
+            xlWorkSheet.SaveAs(filename)
+            xlWorkBook.Close()
+            xlApp.Quit()
+            xlApp = New Excel.Application
+            xlApp.Visible = True
 
-            xlWorkBookls = xlAppls.Workbooks.Open(filename)
-            xlWorkSheetls = xlWorkBookls.Worksheets("Sheet1")
-            xlWorkSheetls.Activate()
+            xlWorkBook = xlApp.Workbooks.Open(filename)
+            xlWorkSheet = xlWorkBook.Worksheets("Sheet1")
+            xlWorkSheet.Activate()
         Catch ex As Exception
 
         End Try
@@ -192,26 +192,26 @@ Public Class StockAdjustment
                 info = New System.IO.FileInfo(deskpath & "\" & filename & ".xls")
             End While
             filename = deskpath & "\" & filename & ".xls"
-            Dim xlAppls As New Excel.Application
-            Dim xlWorkBookls As Excel.Workbook = xlAppls.Workbooks.Add(System.Reflection.Missing.Value)
-            Dim xlWorkSheetls As Excel.Worksheet = xlWorkBookls.Sheets("sheet1")
+            Dim xlApp As New Excel.Application
+            Dim xlWorkBook As Excel.Workbook = xlApp.Workbooks.Add(System.Reflection.Missing.Value)
+            Dim xlWorkSheet As Excel.Worksheet = xlWorkBook.Sheets("sheet1")
 
-            xlWorkSheetls.Columns.ColumnWidth = 12
-            xlWorkSheetls.Range("A1").Value = "Item Code"
-            xlWorkSheetls.Range("B1").Value = "Product Name"
-            xlWorkSheetls.Range("C1").Value = "HSNCode"
-            xlWorkSheetls.Range("D1").Value = "Item Name"
-            xlWorkSheetls.Range("E1").Value = "Brand"
-            xlWorkSheetls.Range("F1").Value = "Category"
-            xlWorkSheetls.Range("G1").Value = "Sub Category"
-            xlWorkSheetls.Range("H1").Value = "Size"
-            xlWorkSheetls.Range("I1").Value = "Colour"
-            xlWorkSheetls.Range("J1").Value = "Details"
-            xlWorkSheetls.Range("K1").Value = "Price"
-            xlWorkSheetls.Range("L1").Value = "SaleAmount"
-            xlWorkSheetls.Range("M1").Value = "PurchaseAmount"
-            xlWorkSheetls.Range("N1").Value = "GSTAmount"
-            xlWorkSheetls.Range("O1").Value = "Total"
+            xlWorkSheet.Columns.ColumnWidth = 12
+            xlWorkSheet.Range("A1").Value = "Item Code"
+            xlWorkSheet.Range("B1").Value = "Product Name"
+            xlWorkSheet.Range("C1").Value = "HSNCode"
+            xlWorkSheet.Range("D1").Value = "Item Name"
+            xlWorkSheet.Range("E1").Value = "Brand"
+            xlWorkSheet.Range("F1").Value = "Category"
+            xlWorkSheet.Range("G1").Value = "Sub Category"
+            xlWorkSheet.Range("H1").Value = "Size"
+            xlWorkSheet.Range("I1").Value = "Colour"
+            xlWorkSheet.Range("J1").Value = "Details"
+            xlWorkSheet.Range("K1").Value = "Price"
+            xlWorkSheet.Range("L1").Value = "SaleAmount"
+            xlWorkSheet.Range("M1").Value = "PurchaseAmount"
+            xlWorkSheet.Range("N1").Value = "GSTAmount"
+            xlWorkSheet.Range("O1").Value = "Total"
 
             k = 2
             ' Only items with a closing balance above zero are exported.
@@ -219,7 +219,7 @@ Public Class StockAdjustment
             dr1 = com1.ExecuteReader
             While (dr1.Read = True)
 
-                xlWorkSheetls.Range("A" & k).Value = dr1.Item("prdid")
+                xlWorkSheet.Range("A" & k).Value = dr1.Item("prdid")
 
 
                 com2 = New OleDbCommand("select * from product where prdid=? ", con)
@@ -228,15 +228,15 @@ Public Class StockAdjustment
                 ' If several product rows match, each overwrites columns B to J, so the last one
                 ' read wins. If none match, those cells stay blank.
                 While (dr2.Read = True)
-                    xlWorkSheetls.Range("B" & k).Value = dr2.Item("productname")
-                    xlWorkSheetls.Range("C" & k).Value = dr2.Item("hsncode")
-                    xlWorkSheetls.Range("D" & k).Value = dr2.Item("itemname")
-                    xlWorkSheetls.Range("E" & k).Value = dr2.Item("brand")
-                    xlWorkSheetls.Range("F" & k).Value = dr2.Item("category")
-                    xlWorkSheetls.Range("G" & k).Value = dr2.Item("subcategory")
-                    xlWorkSheetls.Range("H" & k).Value = dr2.Item("size")
-                    xlWorkSheetls.Range("I" & k).Value = dr2.Item("colour")
-                    xlWorkSheetls.Range("J" & k).Value = dr2.Item("details")
+                    xlWorkSheet.Range("B" & k).Value = dr2.Item("productname")
+                    xlWorkSheet.Range("C" & k).Value = dr2.Item("hsncode")
+                    xlWorkSheet.Range("D" & k).Value = dr2.Item("itemname")
+                    xlWorkSheet.Range("E" & k).Value = dr2.Item("brand")
+                    xlWorkSheet.Range("F" & k).Value = dr2.Item("category")
+                    xlWorkSheet.Range("G" & k).Value = dr2.Item("subcategory")
+                    xlWorkSheet.Range("H" & k).Value = dr2.Item("size")
+                    xlWorkSheet.Range("I" & k).Value = dr2.Item("colour")
+                    xlWorkSheet.Range("J" & k).Value = dr2.Item("details")
                 End While
                 dr2.Close()
 
@@ -246,11 +246,11 @@ Public Class StockAdjustment
                 ' Same rule for prices: the last matching purchaseproduct row fills K to O, and an
                 ' item with no purchase row leaves them empty.
                 While (dr2.Read = True)
-                    xlWorkSheetls.Range("K" & k).Value = dr2.Item("itemprice")
-                    xlWorkSheetls.Range("L" & k).Value = dr2.Item("saleamt")
-                    xlWorkSheetls.Range("M" & k).Value = dr2.Item("puramt")
-                    xlWorkSheetls.Range("N" & k).Value = dr2.Item("gstamt")
-                    xlWorkSheetls.Range("O" & k).Value = dr2.Item("totalamt")
+                    xlWorkSheet.Range("K" & k).Value = dr2.Item("itemprice")
+                    xlWorkSheet.Range("L" & k).Value = dr2.Item("saleamt")
+                    xlWorkSheet.Range("M" & k).Value = dr2.Item("puramt")
+                    xlWorkSheet.Range("N" & k).Value = dr2.Item("gstamt")
+                    xlWorkSheet.Range("O" & k).Value = dr2.Item("totalamt")
                 End While
                 dr2.Close()
 
@@ -259,19 +259,19 @@ Public Class StockAdjustment
             End While
             dr1.Close()
             ' This range must span every header column written above, A to O here.
-            Dim Title = xlWorkSheetls.Range("A1", "O1")
+            Dim Title = xlWorkSheet.Range("A1", "O1")
             Title.Font.Bold = True
             Title.Font.Size = 12
 
-            xlWorkSheetls.SaveAs(filename)
-            xlWorkBookls.Close()
-            xlAppls.Quit()
-            xlAppls = New Excel.Application
-            xlAppls.Visible = True
+            xlWorkSheet.SaveAs(filename)
+            xlWorkBook.Close()
+            xlApp.Quit()
+            xlApp = New Excel.Application
+            xlApp.Visible = True
 
-            xlWorkBookls = xlAppls.Workbooks.Open(filename)
-            xlWorkSheetls = xlWorkBookls.Worksheets("Sheet1")
-            xlWorkSheetls.Activate()
+            xlWorkBook = xlApp.Workbooks.Open(filename)
+            xlWorkSheet = xlWorkBook.Worksheets("Sheet1")
+            xlWorkSheet.Activate()
         Catch ex As Exception
 
         End Try
