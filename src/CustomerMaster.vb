@@ -5,7 +5,7 @@ Imports Microsoft.Office.Interop
 Public Class CustomerMaster
     Dim query As String
     Dim context As String
-    Dim flag As Boolean
+    Dim customerExists As Boolean
     Dim myid As Integer
     Dim pos As Integer
     Dim no, k As Integer
@@ -160,8 +160,8 @@ Public Class CustomerMaster
     End Sub
     ''' <summary>
     ''' A duplicate means a row with the same name and the same mobile. Either one alone may repeat.
-    ''' When a match is found, flag is set and a message is shown. If the query fails, flag keeps
-    ''' its previous value.
+    ''' When a match is found, customerExists is set and a message is shown. If the query fails,
+    ''' customerExists keeps its previous value.
     ''' </summary>
     Public Sub checkAlready()
         Try
@@ -170,7 +170,7 @@ Public Class CustomerMaster
             scom1.Parameters.AddWithValue("@mobile", txtcustomermobile.Text)
             sdr1 = scom1.ExecuteReader
             If sdr1.Read Then
-                flag = True
+                customerExists = True
                 MsgBox("Record Already Exist.", , "Exist")
             End If
             sdr1.Close()
@@ -194,11 +194,11 @@ Public Class CustomerMaster
                 ' Any context other than "Add" runs the update. cmdedit sets "Edit", and the
                 ' update targets the id held in txtid.
                 If context = "Add" Then
-                    ' The flag must be reset here because checkAlready only ever sets it to True
-                    ' and never back to False.
-                    flag = False
+                    ' customerExists must be reset here because checkAlready only ever sets it to
+                    ' True and never back to False.
+                    customerExists = False
                     checkAlready()
-                    If flag = False Then
+                    If customerExists = False Then
                         myid = FindNextNo("customer")
                         ' The insert has no column list, so the values must follow the customer
                         ' table's column order: name, mobile, address, city, state, pincode,

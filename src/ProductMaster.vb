@@ -157,8 +157,9 @@ Public Class ProductMaster
         End Try
     End Sub
     ''' <summary>
-    ''' Sets codeExists to True and shows a message when a product already has this prdid. It never sets
-    ''' codeExists back to False, and a query error shows its own message and leaves codeExists unchanged.
+    ''' Sets codeExists to True and shows a message when a product already has this prdid. It never
+    ''' sets codeExists back to False, and a query error shows its own message and leaves codeExists
+    ''' unchanged.
     ''' </summary>
     Private Sub checkbarcode(ByVal myicode As String)
         Try
@@ -193,7 +194,8 @@ Public Class ProductMaster
             ' as typed.
             If txtitemcode.Text <> "" Then
                 If context = "Add" Then
-                    ' checkbarcode only ever sets codeExists to True, so it is reset before each call.
+                    ' checkbarcode only ever sets codeExists to True, so it is reset before each
+                    ' call.
                     codeExists = False
                     checkbarcode(txtitemcode.Text)
                     If codeExists = True Then
@@ -282,8 +284,8 @@ Public Class ProductMaster
             com1 = New OleDbCommand("select * from product where id=?", con)
             com1.Parameters.AddWithValue("@id", Val(txtsrno.Text))
             dr1 = com1.ExecuteReader
-            ' Setting the text boxes fires their TextChanged handlers, so while searchMode is set the
-            ' grid is re-filtered to the clicked record's values.
+            ' Setting the text boxes fires their TextChanged handlers, so while searchMode is set
+            ' the grid is re-filtered to the clicked record's values.
             Do While dr1.Read
                 txtsrno.Text = dr1.Item("id")
                 txtitemcode.Text = dr1.Item("prdid").ToString
@@ -318,8 +320,8 @@ Public Class ProductMaster
         ClearText()
         EnableButton(True)
         EnableText(False)
-        ' ClearText ran with searchMode still set, so each cleared field that held text re-ran the
-        ' search. The reset below leaves the unfiltered list and no parameters either way.
+        ' ClearText ran with searchMode still set, so each cleared field that held text re-ran
+        ' the search. The reset below leaves the unfiltered list and no parameters either way.
         searchMode = False
         query = "select * from product order by id"
         queryparams.Clear()

@@ -49,7 +49,7 @@ Public Class PurchaseDisplay
         ' purchases whose ids the grid last showed.
         query = "select * from purchase order by id"
         ShowGrid()
-        ShowGrid1()
+        ShowProductGrid()
 
         com1 = New OleDbCommand("select Sum(qtytotal) from purchase", con)
         ' This is the total over all purchases and is set only on load, so a search does not
@@ -77,7 +77,7 @@ Public Class PurchaseDisplay
     ''' <summary>
     ''' This lists every line item, and clicking a purchase narrows it to that purchase's items.
     ''' </summary>
-    Private Sub ShowGrid1()
+    Private Sub ShowProductGrid()
         Try
             Dim dt As New DataTable
             da1 = New OleDbDataAdapter("Select * from purchaseproduct order by id", con)

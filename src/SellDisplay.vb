@@ -32,7 +32,7 @@ Public Class SellDisplay
         ' query is shared by search, clear, refresh and export.
         query = "select InvoiceId,InvoiceDate,CustName,Sub_total,Qty_total,Discount_total,Tax_total,Grand_total,CustMobile from sale order by sale.id"
         ShowGrid()
-        ShowGrid1()
+        ShowProductGrid()
         com1 = New OleDbCommand("select Sum(qty_total) from sale", con)
         ' This totals quantity over all sales and is not recalculated when a search narrows the
         ' grid.
@@ -55,7 +55,7 @@ Public Class SellDisplay
             MsgBox(ex.Message, , "Show Grid Error")
         End Try
     End Sub
-    Private Sub ShowGrid1()
+    Private Sub ShowProductGrid()
         Try
             Dim dt As New DataTable
             da1 = New OleDbDataAdapter("select Sale,Prdid,HSNCode,ItemName,ItemQty,ItemBaseAmt,ItemDiscount,ItemTax,ItemTaxAmt,ItemTotAmt from saleproduct order by id", con)

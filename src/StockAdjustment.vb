@@ -58,7 +58,7 @@ Public Class StockAdjustment
                 itm_code = dgvstockmanage.Rows(e.RowIndex).Cells(0).Value
                 itm_name = dgvstockmanage.Rows(e.RowIndex).Cells(1).Value
                 lblp3item.Text = itm_code
-                CreatePanel3()
+                CreateLedgerData()
                 Panel3.Show()
             End If
         Catch ex As Exception
@@ -70,7 +70,7 @@ Public Class StockAdjustment
     ''' Fills the ledger grid for itm_code in id order. Quantities and balances are shown to one
     ''' decimal place.
     ''' </summary>
-    Private Sub CreatePanel3()
+    Private Sub CreateLedgerData()
         Try
             dgvladger.Rows.Clear()
             com1 = New OleDbCommand("select * from ladger where LadgerPrdId=? order by id", con)
