@@ -310,7 +310,7 @@ Public Class Receipt
             Clipboard.SetDataObject(sb.ToString)
             ' The number gets the prefix 91 and the text is URL-encoded. The same text is also
             ' left on the clipboard.
-            Process.Start("whatsapp://send?phone=91" + custmobile + "&text=" + HttpUtility.UrlEncode((sb).ToString))
+            Process.Start("whatsapp://send?phone=91" + custmobile + "&text=" + HttpUtility.UrlEncode(sb.ToString))
         End If
     End Sub
 

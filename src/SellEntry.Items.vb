@@ -5,7 +5,6 @@ Partial Public Class SellEntry
 
     Public Sub FillItems()
         Try
-            Dim i As Integer
             Dim g As Graphics
             Dim txt As String
             Dim img As Image
@@ -49,13 +48,13 @@ Partial Public Class SellEntry
                 pic.Left = lft
                 pic.SizeMode = PictureBoxSizeMode.StretchImage
                 pic.BorderStyle = BorderStyle.FixedSingle
-                picstr = (imagedir & sdr1("prdimage"))
+                picstr = imagedir & sdr1("prdimage")
                 ' A picture that is missing gives a blank tile, and the tiles after it still show.
                 img = If(IO.File.Exists(picstr), Image.FromFile(picstr), New Bitmap(240, 240))
                 g = Graphics.FromImage(img)
                 ' The caption is the short name, then on a second line the price to 2 decimals,
                 ' "@", the base and the unit.
-                txt = sdr1("prdshortname") & vbCrLf & FormatNumber(sdr1("prdretailprice"), 2) & " @ " & sdr1("base") & " " & FindUnit(sdr1("baseunittype")) 'str
+                txt = sdr1("prdshortname") & vbCrLf & FormatNumber(sdr1("prdretailprice"), 2) & " @ " & sdr1("base") & " " & FindUnit(sdr1("baseunittype"))
 
                 ' Here the tile name is the product id. The category list handler names tiles by
                 ' their caption text instead.
@@ -65,14 +64,13 @@ Partial Public Class SellEntry
                     ' tile. Under StretchImage its place scales with the image, and style 3 tiles
                     ' get no caption.
                     Using f As New Font("Tahoma", 14), b As New SolidBrush(Color.Blue)
-                        g.DrawString(txt, f, b, 5, 165) 'Graphic
+                        g.DrawString(txt, f, b, 5, 165)
                     End Using
                 End If
                 g.Dispose()
                 ' The tile keeps a copy, so the source image and its file are released.
                 pic.Image = New Bitmap(img)
                 img.Dispose()
-                i = i + 1
                 PanelItems.Controls.Add(pic)
                 If MyRStyleId = 1 Then
                     lft = lft + 200 + 10
@@ -106,7 +104,6 @@ Partial Public Class SellEntry
     End Sub
     Private Sub lstcategory_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles lstcategory.SelectedIndexChanged
         Try
-            Dim i As Integer
             Dim g As Graphics
             Dim txt As String
             Dim img As Image
@@ -132,20 +129,19 @@ Partial Public Class SellEntry
                 ' CenterImage does not scale the picture, unlike the stretched tiles in FillItems.
                 pic.SizeMode = PictureBoxSizeMode.CenterImage
                 pic.BorderStyle = BorderStyle.FixedSingle
-                picstr = (imagedir & sdr1("prdimage"))
+                picstr = imagedir & sdr1("prdimage")
                 ' A picture that is missing gives a blank tile, and the tiles after it still show.
                 img = If(IO.File.Exists(picstr), Image.FromFile(picstr), New Bitmap(240, 240))
                 g = Graphics.FromImage(img)
-                txt = sdr1("prdshortname") & vbCrLf & FormatNumber(sdr1("prdretailprice"), 2) & " @ " & sdr1("base") & " " & FindUnit(sdr1("baseunittype")) 'str
+                txt = sdr1("prdshortname") & vbCrLf & FormatNumber(sdr1("prdretailprice"), 2) & " @ " & sdr1("base") & " " & FindUnit(sdr1("baseunittype"))
 
                 pic.Name = txt
                 Using f As New Font("Tahoma", 14), b As New SolidBrush(Color.Blue)
-                    g.DrawString(txt, f, b, 5, 165) 'Graphic
+                    g.DrawString(txt, f, b, 5, 165)
                 End Using
                 g.Dispose()
                 pic.Image = New Bitmap(img)
                 img.Dispose()
-                i = i + 1
                 PanelItems.Controls.Add(pic)
                 lft = lft + 200 + 10
                 If (lft + 200) > 800 Then

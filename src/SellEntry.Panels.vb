@@ -304,7 +304,7 @@ Partial Public Class SellEntry
         Dim s As String = ""
         ' PdfReader numbers pages from 1. Text from all pages is joined into one message.
         For pageNum As Integer = 1 To pdfReader.NumberOfPages Step 1
-            s = s & (iTextSharp.text.pdf.parser.PdfTextExtractor.GetTextFromPage(pdfReader, pageNum))
+            s = s & iTextSharp.text.pdf.parser.PdfTextExtractor.GetTextFromPage(pdfReader, pageNum)
 
         Next
         pdfReader.Close()
