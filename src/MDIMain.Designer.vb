@@ -61,7 +61,7 @@ Partial Class MDIMain
         Me.mnucustbal = New System.Windows.Forms.ToolStripMenuItem
         Me.mnusalessummary = New System.Windows.Forms.ToolStripMenuItem
         Me.mnusalesbydate = New System.Windows.Forms.ToolStripMenuItem
-        Me.mnutodatcatsale = New System.Windows.Forms.ToolStripMenuItem
+        Me.mnutodaycatsale = New System.Windows.Forms.ToolStripMenuItem
         Me.mnutodayprodsale = New System.Windows.Forms.ToolStripMenuItem
         Me.mnusalebycat = New System.Windows.Forms.ToolStripMenuItem
         Me.mnusalebyprod = New System.Windows.Forms.ToolStripMenuItem
@@ -330,7 +330,7 @@ Partial Class MDIMain
         '
         'mnureports
         '
-        Me.mnureports.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnusellreport, Me.mnupurchasedisplay, Me.mnuladgerreport, Me.mnucustbal, Me.mnusalessummary, Me.mnusalesbydate, Me.mnutodatcatsale, Me.mnutodayprodsale, Me.mnusalebycat, Me.mnusalebyprod, Me.mnusalebycust, Me.mnusalesbrand})
+        Me.mnureports.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnusellreport, Me.mnupurchasedisplay, Me.mnuladgerreport, Me.mnucustbal, Me.mnusalessummary, Me.mnusalesbydate, Me.mnutodaycatsale, Me.mnutodayprodsale, Me.mnusalebycat, Me.mnusalebyprod, Me.mnusalebycust, Me.mnusalesbrand})
         Me.mnureports.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.mnureports.ForeColor = System.Drawing.Color.DarkBlue
         Me.mnureports.Name = "mnureports"
@@ -381,13 +381,13 @@ Partial Class MDIMain
         Me.mnusalesbydate.Size = New System.Drawing.Size(276, 22)
         Me.mnusalesbydate.Text = "Sales Totals By Date"
         '
-        'mnutodatcatsale
+        'mnutodaycatsale
         '
-        Me.mnutodatcatsale.ForeColor = System.Drawing.Color.DarkBlue
-        Me.mnutodatcatsale.Name = "mnutodatcatsale"
-        Me.mnutodatcatsale.Size = New System.Drawing.Size(276, 22)
-        Me.mnutodatcatsale.Text = "Today Sales By Category"
-        Me.mnutodatcatsale.Visible = False
+        Me.mnutodaycatsale.ForeColor = System.Drawing.Color.DarkBlue
+        Me.mnutodaycatsale.Name = "mnutodaycatsale"
+        Me.mnutodaycatsale.Size = New System.Drawing.Size(276, 22)
+        Me.mnutodaycatsale.Text = "Today Sales By Category"
+        Me.mnutodaycatsale.Visible = False
         '
         'mnutodayprodsale
         '
@@ -515,7 +515,7 @@ Partial Class MDIMain
     Friend WithEvents mnusalesbydate As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnusalebycat As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnusalebyprod As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents mnutodatcatsale As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnutodaycatsale As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnutodayprodsale As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnustyler As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnustyle1 As System.Windows.Forms.ToolStripMenuItem

@@ -9,7 +9,7 @@ Partial Public Class SellEntry
     Private Sub PDF_Papersize4(ByVal fname As String)
         Dim Width1() As Single
         Dim ftype, ftype1 As BaseFont
-        Dim tblDetailIfo As PdfPTable
+        Dim tblDetailInfo As PdfPTable
         Dim rcell As PdfPCell
         Dim paracurrent As Paragraph
         Dim tableheight As Integer
@@ -73,51 +73,51 @@ Partial Public Class SellEntry
             paracurrent.Alignment = Element.ALIGN_CENTER
             pdfdoc.Add(paracurrent)
 
-            tblDetailIfo = New PdfPTable(4)
+            tblDetailInfo = New PdfPTable(4)
             ' Relative widths summing to 206 give the item column 86/206 of the row, about 116 of
             ' 278 points at size 4. Keep them equal to the header table's widths so the columns
             ' line up.
             Width1 = New Single(3) {86, 40, 40, 40}
-            tblDetailIfo.SetWidths(Width1)
-            tblDetailIfo.WidthPercentage = 100
+            tblDetailInfo.SetWidths(Width1)
+            tblDetailInfo.WidthPercentage = 100
             ' Five-point left and right margins leave the paper width less 10 points for the
             ' table. With PrintPaperSize 4 that is 288 - 10 = 278 points. LockedWidth makes this
             ' TotalWidth apply instead of WidthPercentage.
-            tblDetailIfo.TotalWidth = PrintPaperSize * 72 - 10
-            tblDetailIfo.LockedWidth = True
+            tblDetailInfo.TotalWidth = PrintPaperSize * 72 - 10
+            tblDetailInfo.LockedWidth = True
 
             rcell = New PdfPCell(New Phrase("Item", New Font(ftype, 10, Me.Font.Bold)))
             rcell.HorizontalAlignment = Element.ALIGN_CENTER
             rcell.Border = 0
-            tblDetailIfo.AddCell(rcell)
+            tblDetailInfo.AddCell(rcell)
 
             rcell = New PdfPCell(New Phrase("Qty", New Font(ftype, 10, Me.Font.Bold)))
             rcell.HorizontalAlignment = Element.ALIGN_CENTER
             rcell.Border = 0
-            tblDetailIfo.AddCell(rcell)
+            tblDetailInfo.AddCell(rcell)
 
             rcell = New PdfPCell(New Phrase("Rate", New Font(ftype, 10, Me.Font.Bold)))
             rcell.HorizontalAlignment = Element.ALIGN_CENTER
             rcell.Border = 0
-            tblDetailIfo.AddCell(rcell)
+            tblDetailInfo.AddCell(rcell)
 
             rcell = New PdfPCell(New Phrase("Total", New Font(ftype, 10, Me.Font.Bold)))
             rcell.HorizontalAlignment = Element.ALIGN_CENTER
             rcell.Border = 0
-            tblDetailIfo.AddCell(rcell)
+            tblDetailInfo.AddCell(rcell)
 
-            pdfdoc.Add(tblDetailIfo)
+            pdfdoc.Add(tblDetailInfo)
 
             paracurrent = New Paragraph("---------------------------------------------------------------------------------", New Font(ftype1, 10))
             paracurrent.Alignment = Element.ALIGN_CENTER
             pdfdoc.Add(paracurrent)
 
-            tblDetailIfo = New PdfPTable(4)
+            tblDetailInfo = New PdfPTable(4)
             Width1 = New Single(3) {86, 40, 40, 40}
-            tblDetailIfo.SetWidths(Width1)
-            tblDetailIfo.WidthPercentage = 100
-            tblDetailIfo.TotalWidth = PrintPaperSize * 72 - 10
-            tblDetailIfo.LockedWidth = True
+            tblDetailInfo.SetWidths(Width1)
+            tblDetailInfo.WidthPercentage = 100
+            tblDetailInfo.TotalWidth = PrintPaperSize * 72 - 10
+            tblDetailInfo.LockedWidth = True
 
             ' Ordering by id prints the lines in the order they were stored.
             scom2 = New SQLiteCommand("select * from saleproduct where sale=" & myid & " order by id", scon)
@@ -128,26 +128,26 @@ Partial Public Class SellEntry
                 rcell = New PdfPCell(New Phrase(sdr2!item_name.ToString + " " + sdr2!extrainfo.ToString, New Font(ftype1, 10)))
                 rcell.HorizontalAlignment = Element.ALIGN_CENTER
                 rcell.Border = 0
-                tblDetailIfo.AddCell(rcell)
+                tblDetailInfo.AddCell(rcell)
 
                 rcell = New PdfPCell(New Phrase(FormatNumber(sdr2!item_qty.ToString, 2) + " " + sdr2!baseunitname.ToString, New Font(ftype1, 10)))
                 rcell.HorizontalAlignment = Element.ALIGN_CENTER
                 rcell.Border = 0
-                tblDetailIfo.AddCell(rcell)
+                tblDetailInfo.AddCell(rcell)
 
 
                 rcell = New PdfPCell(New Phrase(FormatNumber(sdr2!item_price.ToString, 2), New Font(ftype1, 10)))
                 rcell.HorizontalAlignment = Element.ALIGN_CENTER
                 rcell.Border = 0
-                tblDetailIfo.AddCell(rcell)
+                tblDetailInfo.AddCell(rcell)
 
                 rcell = New PdfPCell(New Phrase(FormatNumber(sdr2!item_ttl_price.ToString, 2), New Font(ftype1, 10)))
                 rcell.HorizontalAlignment = Element.ALIGN_CENTER
                 rcell.Border = 0
-                tblDetailIfo.AddCell(rcell)
+                tblDetailInfo.AddCell(rcell)
             Loop
             sdr2.Close()
-            pdfdoc.Add(tblDetailIfo)
+            pdfdoc.Add(tblDetailInfo)
 
             paracurrent = New Paragraph("---------------------------------------------------------------------------------", New Font(ftype1, 10))
             paracurrent.Alignment = Element.ALIGN_CENTER
@@ -155,95 +155,95 @@ Partial Public Class SellEntry
 
             ' No SetWidths here, so the four columns are equal. Each totals row must fill exactly
             ' four cells: a blank cell, a two-column label, then the value.
-            tblDetailIfo = New PdfPTable(4)
+            tblDetailInfo = New PdfPTable(4)
 
-            tblDetailIfo.WidthPercentage = 100
-            tblDetailIfo.TotalWidth = PrintPaperSize * 72 - 10
-            tblDetailIfo.LockedWidth = True
+            tblDetailInfo.WidthPercentage = 100
+            tblDetailInfo.TotalWidth = PrintPaperSize * 72 - 10
+            tblDetailInfo.LockedWidth = True
 
             rcell = New PdfPCell(New Phrase("", New Font(ftype1, 10)))
             rcell.HorizontalAlignment = Element.ALIGN_CENTER
             rcell.Border = 0
-            tblDetailIfo.AddCell(rcell)
+            tblDetailInfo.AddCell(rcell)
 
             rcell = New PdfPCell(New Phrase("Sub Total", New Font(ftype1, 10)))
             rcell.Colspan = 2
             rcell.HorizontalAlignment = Element.ALIGN_LEFT
             rcell.Border = 0
-            tblDetailIfo.AddCell(rcell)
+            tblDetailInfo.AddCell(rcell)
 
             rcell = New PdfPCell(New Phrase(FormatNumber(sdr1!sub_total.ToString, 2), New Font(ftype1, 10)))
             rcell.HorizontalAlignment = Element.ALIGN_RIGHT
             rcell.Border = 0
-            tblDetailIfo.AddCell(rcell)
+            tblDetailInfo.AddCell(rcell)
 
 
             rcell = New PdfPCell(New Phrase("", New Font(ftype1, 10)))
             rcell.HorizontalAlignment = Element.ALIGN_CENTER
             rcell.Border = 0
-            tblDetailIfo.AddCell(rcell)
+            tblDetailInfo.AddCell(rcell)
 
             rcell = New PdfPCell(New Phrase("Tax", New Font(ftype1, 10)))
             rcell.Colspan = 2
             rcell.HorizontalAlignment = Element.ALIGN_LEFT
             rcell.Border = 0
-            tblDetailIfo.AddCell(rcell)
+            tblDetailInfo.AddCell(rcell)
 
             rcell = New PdfPCell(New Phrase(FormatNumber(sdr1!tax_total.ToString, 2), New Font(ftype1, 10)))
             rcell.HorizontalAlignment = Element.ALIGN_RIGHT
             rcell.Border = 0
-            tblDetailIfo.AddCell(rcell)
+            tblDetailInfo.AddCell(rcell)
 
             rcell = New PdfPCell(New Phrase("", New Font(ftype1, 10)))
             rcell.HorizontalAlignment = Element.ALIGN_CENTER
             rcell.Border = 0
-            tblDetailIfo.AddCell(rcell)
+            tblDetailInfo.AddCell(rcell)
 
             rcell = New PdfPCell(New Phrase("Discount", New Font(ftype1, 10)))
             rcell.Colspan = 2
             rcell.HorizontalAlignment = Element.ALIGN_LEFT
             rcell.Border = 0
-            tblDetailIfo.AddCell(rcell)
+            tblDetailInfo.AddCell(rcell)
 
             rcell = New PdfPCell(New Phrase(FormatNumber(sdr1!discount_total.ToString, 2), New Font(ftype1, 10)))
             rcell.HorizontalAlignment = Element.ALIGN_RIGHT
             rcell.Border = 0
-            tblDetailIfo.AddCell(rcell)
+            tblDetailInfo.AddCell(rcell)
 
             rcell = New PdfPCell(New Phrase("", New Font(ftype1, 10)))
             rcell.HorizontalAlignment = Element.ALIGN_CENTER
             rcell.Border = 0
-            tblDetailIfo.AddCell(rcell)
+            tblDetailInfo.AddCell(rcell)
 
             rcell = New PdfPCell(New Phrase("Delivery Charge", New Font(ftype1, 10)))
             rcell.Colspan = 2
             rcell.HorizontalAlignment = Element.ALIGN_LEFT
             rcell.Border = 0
-            tblDetailIfo.AddCell(rcell)
+            tblDetailInfo.AddCell(rcell)
 
             rcell = New PdfPCell(New Phrase(FormatNumber(sdr1!deliverycharge.ToString, 2), New Font(ftype1, 10)))
             rcell.HorizontalAlignment = Element.ALIGN_RIGHT
             rcell.Border = 0
-            tblDetailIfo.AddCell(rcell)
+            tblDetailInfo.AddCell(rcell)
 
 
             rcell = New PdfPCell(New Phrase("", New Font(ftype1, 10)))
             rcell.HorizontalAlignment = Element.ALIGN_CENTER
             rcell.Border = 0
-            tblDetailIfo.AddCell(rcell)
+            tblDetailInfo.AddCell(rcell)
 
             rcell = New PdfPCell(New Phrase("Total", New Font(ftype1, 10)))
             rcell.Colspan = 2
             rcell.HorizontalAlignment = Element.ALIGN_LEFT
             rcell.Border = 0
-            tblDetailIfo.AddCell(rcell)
+            tblDetailInfo.AddCell(rcell)
 
             rcell = New PdfPCell(New Phrase(FormatNumber(sdr1!grand_total.ToString, 2), New Font(ftype1, 10)))
             rcell.HorizontalAlignment = Element.ALIGN_RIGHT
             rcell.Border = 0
-            tblDetailIfo.AddCell(rcell)
+            tblDetailInfo.AddCell(rcell)
 
-            pdfdoc.Add(tblDetailIfo)
+            pdfdoc.Add(tblDetailInfo)
 
             paracurrent = New Paragraph("---------------------------------------------------------------------------------", New Font(ftype1, 10))
             paracurrent.Alignment = Element.ALIGN_CENTER
