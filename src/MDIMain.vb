@@ -433,7 +433,7 @@ Public Class MDIMain
     ''' The "Today Sales By Category" item is hidden in the designer, so this handler runs only if
     ''' it is made visible.
     ''' </summary>
-    Private Sub mnutodatcatsale_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnutodaycatsale.Click
+    Private Sub mnutodaycatsale_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnutodaycatsale.Click
         If Not IsNothing(RTodaySalesCategory) Then
             If RTodaySalesCategory.IsDisposed = False Then
                 RTodaySalesCategory.Show()
